@@ -1,0 +1,51 @@
+Partial Class FormUtility2
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TxtInTdb1 As System.Windows.Forms.TextBox
+    Friend WithEvents RadioButtonCV_ABS1 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents TxtInAbs1 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtInRH1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButtonCV_RH2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonCV_ABS2 As System.Windows.Forms.RadioButton
+    Friend WithEvents TxtInAbs2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents TxtInRH2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents TxtInTdb2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents ChangeAltitude As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ComboBoxKindRoom As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxPositionDoor As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxPositionWall As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButtonCV_RH3 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonCV_ABS3 As System.Windows.Forms.RadioButton
+    Friend WithEvents TxtInAbs3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents TxtInRH3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents TxtInTdb3 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtOpenHoles As System.Windows.Forms.TextBox
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Label_TotalMoistureLoad As System.Windows.Forms.Label
+    Friend WithEvents Label_TotalVentilation2 As System.Windows.Forms.Label
+    Friend WithEvents Label_OpenHolesFlow As System.Windows.Forms.Label
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxPoolFunctionFactor As System.Windows.Forms.ComboBox
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents TxtPoolWaterTdb1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents TxtPool_Surface1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents TxtPool_Length1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+End Class
