@@ -30,7 +30,7 @@ Partial Public Class FormUtility
             aus1 = Val(TxtInQ1.Text) + Val(TxtInQ2.Text)
             ' Str puts a leading space before positive numbers, and Trim removes it before
             ' formatting.
-            TxtOutQ3.Text = Calculate_Sub.FORMAT_NUM(Str(aus1).Trim)
+            TxtOutQ3.Text = Calculate_Sub.FORMAT_NUM(Str(aus1).Trim, False, 0)
         ElseIf CheckBoxQ1.Checked And CheckBoxQ3.Checked Then 'Q3 e Q1 noti
             ' Q3 is raised to Q1 so the derived Q2 is never negative, e.g. Q3=500 and Q1=800 give
             ' Q3=800 and Q2=0.
@@ -38,14 +38,14 @@ Partial Public Class FormUtility
                 TxtOutQ3.Text = TxtInQ1.Text
             End If
             aus1 = Val(TxtOutQ3.Text) - Val(TxtInQ1.Text)
-            TxtInQ2.Text = Calculate_Sub.FORMAT_NUM(Str(aus1).Trim)
+            TxtInQ2.Text = Calculate_Sub.FORMAT_NUM(Str(aus1).Trim, False, 0)
         ElseIf CheckBoxQ2.Checked And CheckBoxQ3.Checked Then 'Q3 e Q2 noti
             ' Same rule as for Q1: Q1 is never derived below zero.
             If Val(TxtOutQ3.Text) < Val(TxtInQ2.Text) Then
                 TxtOutQ3.Text = TxtInQ2.Text
             End If
             aus1 = Val(TxtOutQ3.Text) - Val(TxtInQ2.Text)
-            TxtInQ1.Text = Calculate_Sub.FORMAT_NUM(Str(aus1).Trim)
+            TxtInQ1.Text = Calculate_Sub.FORMAT_NUM(Str(aus1).Trim, False, 0)
         End If
         ' This is the flow-weighted mean, e.g. Tdb1=20, Q1=1000, Tdb2=30, Q2=3000 gives
         ' (20000+90000)/4000 = 27.5. A zero Q3 makes the Double infinite or NaN, and converting it
