@@ -515,6 +515,11 @@ Partial Public Class FormMain
         ' The process inlet temperature is passed twice as ToutF and TinFPro, and Y1Pro is also
         ' passed twice.
         ResultCalc = Calc(AutoRPHRotor, RotorSpeed, OutPurgeInRig, SectorDegreePurge, SectorDegreeRig, DryAirVelFpm, RigAirVelFpm, PurgeAirVelFpm, ToutF, TinFRigOut, TinFPro, Y1Pro, Y1Rig, Y1Pro, RotorTickness, 0)
+        ' Calc returns Nothing, an empty Result, when it refused to run; no result is shown then.
+        If ResultCalc.Equals(New Result) Then
+            ButtonCalc.UseWaitCursor = False
+            Exit Sub
+        End If
 
         'Control for low temperature at the intake of the process air
         If Val(TxtInTPro.Text) > 0 And Val(TxtInTPro.Text) <= 5 And (ComboBoxModel.SelectedIndex < 19 Or ComboBoxModel.SelectedIndex > 24) Then

@@ -180,7 +180,7 @@ Ciclo:
         Dim Dry As String
         ' Image paths are relative to the current working directory, not the program folder.
         ' Image.FromFile throws if a file is missing, and printing stops.
-        Dim PrImg As System.Drawing.Image = Drawing.Image.FromFile(".\images\logo-alta.jpg")
+        Dim PrImg As System.Drawing.Image = Drawing.Image.FromFile("images/logo-alta.jpg")
         Dim largLog As Integer = CInt(PrImg.Width / 12)
         Dim altLog As Integer = CInt(PrImg.Height / 12)
 
@@ -302,13 +302,13 @@ Ciclo:
         e.Graphics.DrawString(PrHeadTitle, fontHTitle, Brushes.Black, rowHead, strfmt)
 
         'Schema
-        Dim modImg As System.Drawing.Image = Drawing.Image.FromFile(".\images\ADS150_1_logo.jpg")
-        Dim telImg As System.Drawing.Image = Drawing.Image.FromFile(".\images\Telaio_AD_print_Color.jpg")
-        Dim arCImg As System.Drawing.Image = Drawing.Image.FromFile(".\images\Freccia_Celeste_right.bmp")
-        Dim arBImg As System.Drawing.Image = Drawing.Image.FromFile(".\images\Freccia_Blue_right.bmp")
-        Dim arRImg As System.Drawing.Image = Drawing.Image.FromFile(".\images\Freccia_Rossa.bmp")
-        Dim arYImg As System.Drawing.Image = Drawing.Image.FromFile(".\images\Freccia_Gialla.bmp")
-        Dim arOImg As System.Drawing.Image = Drawing.Image.FromFile(".\images\Freccia_Arancio.bmp")
+        Dim modImg As System.Drawing.Image = Drawing.Image.FromFile("images/ADS150_1_logo.jpg")
+        Dim telImg As System.Drawing.Image = Drawing.Image.FromFile("images/Telaio_AD_print_Color.jpg")
+        Dim arCImg As System.Drawing.Image = Drawing.Image.FromFile("images/Freccia_Celeste_right.bmp")
+        Dim arBImg As System.Drawing.Image = Drawing.Image.FromFile("images/Freccia_Blue_right.bmp")
+        Dim arRImg As System.Drawing.Image = Drawing.Image.FromFile("images/Freccia_Rossa.bmp")
+        Dim arYImg As System.Drawing.Image = Drawing.Image.FromFile("images/Freccia_Gialla.bmp")
+        Dim arOImg As System.Drawing.Image = Drawing.Image.FromFile("images/Freccia_Arancio.bmp")
 
 
         Dim telLarg As Integer = CInt(telImg.Width / 3.5)
@@ -320,42 +320,42 @@ Ciclo:
         ' image loaded above, but with width and height 0.
         Select Case ComboBoxModel.SelectedIndex
             Case 0, 1
-                modImg = Drawing.Image.FromFile(".\images\ADS150_1_logo.jpg")
+                modImg = Drawing.Image.FromFile("images/ADS150_1_logo.jpg")
                 modLarg = Math.Round(modImg.Width / 12)
                 modAlt = Math.Round(modImg.Height / 12)
 
             Case 2, 3
-                modImg = Drawing.Image.FromFile(".\images\AD150-300_1_logo.jpg")
+                modImg = Drawing.Image.FromFile("images/AD150-300_1_logo.jpg")
                 modLarg = Math.Round(modImg.Width / 10)
                 modAlt = Math.Round(modImg.Height / 10)
 
             Case 4, 5
-                modImg = Drawing.Image.FromFile(".\images\AD600_1_logo.jpg")
+                modImg = Drawing.Image.FromFile("images/AD600_1_logo.jpg")
                 modLarg = Math.Round(modImg.Width / 10)
                 modAlt = Math.Round(modImg.Height / 10)
 
             Case 6, 7
-                modImg = Drawing.Image.FromFile(".\images\AD800_1_logo.jpg")
+                modImg = Drawing.Image.FromFile("images/AD800_1_logo.jpg")
                 modLarg = Math.Round(modImg.Width / 12)
                 modAlt = Math.Round(modImg.Height / 12)
 
             Case 8, 9, 10, 11, 12, 13, 14, 15
-                modImg = Drawing.Image.FromFile(".\images\AD1025_1_logo.jpg")
+                modImg = Drawing.Image.FromFile("images/AD1025_1_logo.jpg")
                 modLarg = Math.Round(modImg.Width / 12)
                 modAlt = Math.Round(modImg.Height / 12)
 
             Case 16, 17, 18
-                modImg = Drawing.Image.FromFile(".\images\AD4050_1_logo.jpg")
+                modImg = Drawing.Image.FromFile("images/AD4050_1_logo.jpg")
                 modLarg = Math.Round(modImg.Width / 12)
                 modAlt = Math.Round(modImg.Height / 12)
 
             Case 19, 20, 21, 22, 23, 24
-                modImg = Drawing.Image.FromFile(".\images\AD7090_1_logo.jpg")
+                modImg = Drawing.Image.FromFile("images/AD7090_1_logo.jpg")
                 modLarg = Math.Round(modImg.Width / 12)
                 modAlt = Math.Round(modImg.Height / 12)
 
             Case 25, 26, 27, 28, 29, 30, 31, 32, 33, 34, 35, 36
-                modImg = Drawing.Image.FromFile(".\images\ADP3090_1_logo.jpg")
+                modImg = Drawing.Image.FromFile("images/ADP3090_1_logo.jpg")
                 modLarg = Math.Round(modImg.Width / 12)
                 modAlt = Math.Round(modImg.Height / 12)
 

@@ -11,6 +11,11 @@ Partial Public Class FormMain
         ' Creazione file PDF
         Dim DryAirFlow As String
 
+        ' The resolver may be set only once, before PDFsharp first looks a font up.
+        If PdfSharp.Fonts.GlobalFontSettings.FontResolver Is Nothing Then
+            PdfSharp.Fonts.GlobalFontSettings.FontResolver = New PdfFontResolver
+        End If
+
 
         Dim pdf = New PdfSharp.Pdf.PdfDocument
         With pdf
@@ -42,7 +47,7 @@ Partial Public Class FormMain
         ' The relative path is resolved against the current working directory, not the program
         ' folder, so the images folder must sit under whatever directory the process was started
         ' from.
-        im = PdfSharp.Drawing.XImage.FromFile(".\images\logo-alta.jpg")
+        im = PdfSharp.Drawing.XImage.FromFile("images/logo-alta.jpg")
         graphic.DrawImage(im, 30, 25, 125, 62)
 
         Dim Testo1 As String
@@ -77,28 +82,28 @@ Partial Public Class FormMain
         ' draws no picture.
         Select Case ComboBoxModel.SelectedIndex
             Case 0, 1
-                im = PdfSharp.Drawing.XImage.FromFile(".\images\ADS150_1_logo.jpg")
+                im = PdfSharp.Drawing.XImage.FromFile("images/ADS150_1_logo.jpg")
                 graphic.DrawImage(im, 350, 152, 190, 140)
             Case 2, 3
-                im = PdfSharp.Drawing.XImage.FromFile(".\images\AD150-300_1_logo.jpg")
+                im = PdfSharp.Drawing.XImage.FromFile("images/AD150-300_1_logo.jpg")
                 graphic.DrawImage(im, 350, 152, 190, 140)
             Case 4, 5
-                im = PdfSharp.Drawing.XImage.FromFile(".\images\AD600_1_logo.jpg")
+                im = PdfSharp.Drawing.XImage.FromFile("images/AD600_1_logo.jpg")
                 graphic.DrawImage(im, 350, 152, 190, 140)
             Case 6, 7
-                im = PdfSharp.Drawing.XImage.FromFile(".\images\AD800_1_logo.jpg")
+                im = PdfSharp.Drawing.XImage.FromFile("images/AD800_1_logo.jpg")
                 graphic.DrawImage(im, 350, 152, 175, 153)
             Case 8, 9, 10, 11, 12, 13, 14, 15
-                im = PdfSharp.Drawing.XImage.FromFile(".\images\AD1025_1_logo.jpg")
+                im = PdfSharp.Drawing.XImage.FromFile("images/AD1025_1_logo.jpg")
                 graphic.DrawImage(im, 330, 152, 219, 153)
             Case 16, 17, 18
-                im = PdfSharp.Drawing.XImage.FromFile(".\images\AD4050_1_logo.jpg")
+                im = PdfSharp.Drawing.XImage.FromFile("images/AD4050_1_logo.jpg")
                 graphic.DrawImage(im, 330, 152, 204, 164)
             Case 19, 20, 21, 22, 23, 24
-                im = PdfSharp.Drawing.XImage.FromFile(".\images\AD7090_1_logo.jpg")
+                im = PdfSharp.Drawing.XImage.FromFile("images/AD7090_1_logo.jpg")
                 graphic.DrawImage(im, 350, 152, 204, 153)
             Case 25, 26, 27, 28, 29, 30, 31, 32, 33, 34, 35, 36
-                im = PdfSharp.Drawing.XImage.FromFile(".\images\ADP3090_1_logo.jpg")
+                im = PdfSharp.Drawing.XImage.FromFile("images/ADP3090_1_logo.jpg")
                 graphic.DrawImage(im, 330, 132, 241, 175)
         End Select
 
@@ -302,28 +307,28 @@ Partial Public Class FormMain
                            New PdfSharp.Drawing.XRect(30, 356, 0, 0), _
                            PdfSharp.Drawing.XStringFormats.TopLeft)
 
-        im = PdfSharp.Drawing.XImage.FromFile(".\images\Telaio_AD_print_Color.jpg")
+        im = PdfSharp.Drawing.XImage.FromFile("images/Telaio_AD_print_Color.jpg")
         graphic.DrawImage(im, 228, 405, 138, 180)
 
-        im = PdfSharp.Drawing.XImage.FromFile(".\images\Freccia_Celeste_right.bmp")
+        im = PdfSharp.Drawing.XImage.FromFile("images/Freccia_Celeste_right.bmp")
         graphic.DrawImage(im, 195, 515, 30, 30)
 
-        im = PdfSharp.Drawing.XImage.FromFile(".\images\Freccia_Blue_right.bmp")
+        im = PdfSharp.Drawing.XImage.FromFile("images/Freccia_Blue_right.bmp")
         graphic.DrawImage(im, 370, 515, 30, 30)
 
         ' Models at index 0 and 1 get no separate regeneration inlet arrow. The rest of the layout
         ' uses the same split: an orange or yellow inlet arrow, a red or yellow wet-air frame, and
         ' a combined or separate label.
         If ComboBoxModel.SelectedIndex() > 1 Then
-            im = PdfSharp.Drawing.XImage.FromFile(".\images\Freccia_Rossa.bmp")
+            im = PdfSharp.Drawing.XImage.FromFile("images/Freccia_Rossa.bmp")
             graphic.DrawImage(im, 370, 455, 30, 30)
         End If
 
         If ComboBoxModel.SelectedIndex() < 2 Then
-            im = PdfSharp.Drawing.XImage.FromFile(".\images\Freccia_Arancio.bmp")
+            im = PdfSharp.Drawing.XImage.FromFile("images/Freccia_Arancio.bmp")
             graphic.DrawImage(im, 195, 455, 30, 30)
         Else
-            im = PdfSharp.Drawing.XImage.FromFile(".\images\Freccia_Gialla.bmp")
+            im = PdfSharp.Drawing.XImage.FromFile("images/Freccia_Gialla.bmp")
             graphic.DrawImage(im, 195, 455, 30, 30)
         End If
 

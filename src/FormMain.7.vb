@@ -70,3 +70,26 @@ Partial Public Class FormMain
 #End Region
 
 End Class
+
+''' <summary>
+''' PDFsharp reads font files through this resolver. Where Liberation Sans, which has Arial's metrics,
+''' is installed, it serves every family the datasheet asks for ("Arial", and "Aria"); elsewhere it
+''' answers Nothing and PDFsharp finds the font itself.
+''' </summary>
+Public Class PdfFontResolver
+    Implements IFontResolver
+
+    Private Const FontFolder As String = "/usr/share/fonts/truetype/liberation/"
+
+    Public Function ResolveTypeface(familyName As String, isBold As Boolean, isItalic As Boolean) As FontResolverInfo Implements IFontResolver.ResolveTypeface
+        Dim style As String = If(isBold, "Bold", "") & If(isItalic, "Italic", "")
+        Dim fontFile As String = FontFolder & "LiberationSans-" & If(style = "", "Regular", style) & ".ttf"
+        If Not System.IO.File.Exists(fontFile) Then Return Nothing
+        Return New FontResolverInfo(fontFile)
+    End Function
+
+    Public Function GetFont(faceName As String) As Byte() Implements IFontResolver.GetFont
+        Return System.IO.File.ReadAllBytes(faceName)
+    End Function
+
+End Class

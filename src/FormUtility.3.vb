@@ -127,4 +127,64 @@ Partial Public Class FormUtility
 
     End Sub
 
+    ''' <summary>
+    ''' The dry bulb and one of RH, absolute humidity or wet bulb (chosen by the radio buttons) give
+    ''' the other two and the dew point, truncated as the form's other results are.
+    ''' </summary>
+    Private Sub ButtonCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        Dim Pressure_Atm As Integer = Calc_press_atm(ChangeAltitude.Value)
+        Dim Tdb As Decimal = Val(TxtInTdb.Text)
+        Dim Result As Decimal
+
+        If RadioButtonCV_CWB.Checked = True Then
+            ' A wet bulb above the dry bulb is cut to the dry bulb, i.e. saturated air.
+            If Val(TxtInTwb.Text) > Tdb Then TxtInTwb.Text = FORMAT_NUM(Str(Tdb).Trim, True, 1)
+            Result = Math.Truncate(Calc_RH_temp_db_temp_wb(Tdb, Val(TxtInTwb.Text), Pressure_Atm) * 10 ^ 1) / 10 ^ 1
+            TxtInRH.Text = FORMAT_NUM(Str(Result).Trim, True, 1)
+            Result = Math.Truncate(Calc_Abs_temp_db_temp_wb(Tdb, Val(TxtInTwb.Text), Pressure_Atm) * 10 ^ 2) / 10 ^ 2
+            TxtInX.Text = FORMAT_NUM(Str(Result).Trim, True, 2)
+        Else
+            If RadioButtonCV_ABS.Checked = True Then
+                ' Absolute humidity above saturation is cut back to its value at RH 100.
+                If Int(Calc_RH_temp_umid_AbsDry(Tdb, Val(TxtInX.Text), Pressure_Atm)) > 100 Then
+                    Result = Math.Truncate(Calc_AbsDry_temp_umid_RH(Tdb, 100, Pressure_Atm) * 10 ^ 2) / 10 ^ 2
+                    TxtInX.Text = FORMAT_NUM(Str(Result).Trim, True, 2)
+                End If
+                Result = Math.Truncate(Calc_RH_temp_umid_AbsDry(Tdb, Val(TxtInX.Text), Pressure_Atm) * 10 ^ 1) / 10 ^ 1
+                TxtInRH.Text = FORMAT_NUM(Str(Result).Trim, True, 1)
+            Else
+                If Val(TxtInRH.Text) > 100 Then TxtInRH.Text = FORMAT_NUM(Str(100).Trim, True, 1)
+                Result = Math.Truncate(Calc_AbsDry_temp_umid_RH(Tdb, Val(TxtInRH.Text), Pressure_Atm) * 10 ^ 2) / 10 ^ 2
+                TxtInX.Text = FORMAT_NUM(Str(Result).Trim, True, 2)
+            End If
+            Result = Math.Truncate(Calc_Twb_Tdb_RH_Pres(Tdb, Val(TxtInRH.Text), Pressure_Atm) * 10 ^ 1) / 10 ^ 1
+            TxtInTwb.Text = FORMAT_NUM(Str(Result).Trim, True, 1)
+        End If
+
+        TxtInTdp.Text = FORMAT_NUM(Str(Calc_DP_temp_umid_RH(Tdb, Val(TxtInRH.Text), Pressure_Atm)).Trim, True, 1)
+
+    End Sub
+
+    ''' <summary>
+    ''' SI to IP: °C to °F, g/kg to grains per pound (x 7, as the main window converts), m3/h to cfm
+    ''' and metres to feet, both whole.
+    ''' </summary>
+    Private Sub ButtonCalcSI_IP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        TxtInTF.Text = FORMAT_NUM(Str(CDec(Val(TxtInTC.Text)) * 1.8D + 32).Trim, True, 1)
+        TxtInXIP.Text = FORMAT_NUM(Str(CDec(Val(TxtInXSI.Text)) * 7).Trim, True, 1)
+        TxtInQIP.Text = FORMAT_NUM(Str(Math.Round(CDec(Val(TxtInQSI.Text)) / CubicMetresHourPerCfm)).Trim, False, 0)
+        TxtInFoot.Text = FORMAT_NUM(Str(Math.Round(CDec(Val(TxtInMetri.Text)) / MetresPerFoot)).Trim, False, 0)
+    End Sub
+
+    Private Sub ButtonCalcPI_SI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        TxtInTC.Text = FORMAT_NUM(Str((CDec(Val(TxtInTF.Text)) - 32) / 1.8D).Trim, True, 1)
+        TxtInXSI.Text = FORMAT_NUM(Str(CDec(Val(TxtInXIP.Text)) / 7).Trim, True, 2)
+        TxtInQSI.Text = FORMAT_NUM(Str(Math.Round(CDec(Val(TxtInQIP.Text)) * CubicMetresHourPerCfm)).Trim, False, 0)
+        TxtInMetri.Text = FORMAT_NUM(Str(Math.Round(CDec(Val(TxtInFoot.Text)) * MetresPerFoot)).Trim, False, 0)
+    End Sub
+
+    Private Const CubicMetresHourPerCfm As Decimal = 1.69901D
+    Private Const MetresPerFoot As Decimal = 0.3048D
+
 End Class
