@@ -1,0 +1,21 @@
+Public Class ActivationTests
+
+    <Fact>
+    Public Sub ShowsThisMachinesSerialAndRefusesEmptyAndWrongKeys()
+        Ui.Run(Sub()
+                   Dim window As New ZalviRel.FormActiveKey()
+                   window.Show()
+                   Assert.Equal(CStr(window.GetSerial()), window.TextBoxSerial.Text)
+                   window.TextBoxActiveKey.Text = ""
+                   window.ButtonActive.PerformClick()
+                   window.TextBoxActiveKey.Text = "12345678"
+                   window.ButtonActive.PerformClick()
+                   Assert.Equal(2, Ui.Messages.Count)
+                   Assert.All(Ui.Messages, Sub(m) Assert.StartsWith("The key you have entered is not valid", m))
+                   Assert.Equal(0L, ZalviRel.My.MySettings.Default.RegisteredKey)
+                   Assert.False(ZalviRel.My.MySettings.Default.ActiveFull)
+                   window.Close()
+               End Sub)
+    End Sub
+
+End Class
