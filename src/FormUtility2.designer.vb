@@ -217,10 +217,10 @@ Partial Class FormUtility2
         '
         'RadioButtonCV_RH1
         '
-        Me.RadioButtonCV_RH1.AutoSize = True
         Me.RadioButtonCV_RH1.Checked = True
         Me.RadioButtonCV_RH1.Location = New System.Drawing.Point(6, 46)
         Me.RadioButtonCV_RH1.Name = "RadioButtonCV_RH1"
+        Me.RadioButtonCV_RH1.Size = New System.Drawing.Size(14, 13)
         Me.RadioButtonCV_RH1.TabIndex = 6
         '
         'TxtInRH1
@@ -241,9 +241,9 @@ Partial Class FormUtility2
         '
         'RadioButtonCV_ABS1
         '
-        Me.RadioButtonCV_ABS1.AutoSize = True
         Me.RadioButtonCV_ABS1.Location = New System.Drawing.Point(6, 69)
         Me.RadioButtonCV_ABS1.Name = "RadioButtonCV_ABS1"
+        Me.RadioButtonCV_ABS1.Size = New System.Drawing.Size(14, 13)
         Me.RadioButtonCV_ABS1.TabIndex = 9
         '
         'TxtInAbs1
@@ -298,10 +298,10 @@ Partial Class FormUtility2
         '
         'RadioButtonCV_RH2
         '
-        Me.RadioButtonCV_RH2.AutoSize = True
         Me.RadioButtonCV_RH2.Checked = True
         Me.RadioButtonCV_RH2.Location = New System.Drawing.Point(6, 46)
         Me.RadioButtonCV_RH2.Name = "RadioButtonCV_RH2"
+        Me.RadioButtonCV_RH2.Size = New System.Drawing.Size(14, 13)
         Me.RadioButtonCV_RH2.TabIndex = 15
         '
         'TxtInRH2
@@ -322,9 +322,9 @@ Partial Class FormUtility2
         '
         'RadioButtonCV_ABS2
         '
-        Me.RadioButtonCV_ABS2.AutoSize = True
         Me.RadioButtonCV_ABS2.Location = New System.Drawing.Point(6, 69)
         Me.RadioButtonCV_ABS2.Name = "RadioButtonCV_ABS2"
+        Me.RadioButtonCV_ABS2.Size = New System.Drawing.Size(14, 13)
         Me.RadioButtonCV_ABS2.TabIndex = 18
         '
         'TxtInAbs2
@@ -334,7 +334,7 @@ Partial Class FormUtility2
         Me.TxtInAbs2.ReadOnly = True
         Me.TxtInAbs2.Size = New System.Drawing.Size(50, 20)
         Me.TxtInAbs2.TabIndex = 19
-        Me.TxtInAbs2.Text = "5.82"
+        Me.TxtInAbs2.Text = "5.79"
         '
         'Label17
         '
@@ -379,10 +379,10 @@ Partial Class FormUtility2
         '
         'RadioButtonCV_RH3
         '
-        Me.RadioButtonCV_RH3.AutoSize = True
         Me.RadioButtonCV_RH3.Checked = True
         Me.RadioButtonCV_RH3.Location = New System.Drawing.Point(6, 46)
         Me.RadioButtonCV_RH3.Name = "RadioButtonCV_RH3"
+        Me.RadioButtonCV_RH3.Size = New System.Drawing.Size(14, 13)
         Me.RadioButtonCV_RH3.TabIndex = 24
         '
         'TxtInRH3
@@ -403,9 +403,9 @@ Partial Class FormUtility2
         '
         'RadioButtonCV_ABS3
         '
-        Me.RadioButtonCV_ABS3.AutoSize = True
         Me.RadioButtonCV_ABS3.Location = New System.Drawing.Point(6, 69)
         Me.RadioButtonCV_ABS3.Name = "RadioButtonCV_ABS3"
+        Me.RadioButtonCV_ABS3.Size = New System.Drawing.Size(14, 13)
         Me.RadioButtonCV_ABS3.TabIndex = 27
         '
         'TxtInAbs3
@@ -452,18 +452,18 @@ Partial Class FormUtility2
         '
         'RadioButtonRoomDimVol
         '
-        Me.RadioButtonRoomDimVol.AutoSize = True
         Me.RadioButtonRoomDimVol.Checked = True
         Me.RadioButtonRoomDimVol.Location = New System.Drawing.Point(6, 19)
         Me.RadioButtonRoomDimVol.Name = "RadioButtonRoomDimVol"
+        Me.RadioButtonRoomDimVol.Size = New System.Drawing.Size(104, 17)
         Me.RadioButtonRoomDimVol.TabIndex = 31
         Me.RadioButtonRoomDimVol.Text = "Dimensions"
         '
         'RadioButtonRoomTotVol
         '
-        Me.RadioButtonRoomTotVol.AutoSize = True
-        Me.RadioButtonRoomTotVol.Location = New System.Drawing.Point(96, 19)
+        Me.RadioButtonRoomTotVol.Location = New System.Drawing.Point(112, 19)
         Me.RadioButtonRoomTotVol.Name = "RadioButtonRoomTotVol"
+        Me.RadioButtonRoomTotVol.Size = New System.Drawing.Size(72, 17)
         Me.RadioButtonRoomTotVol.TabIndex = 32
         Me.RadioButtonRoomTotVol.Text = "Volume"
         '
@@ -685,9 +685,9 @@ Partial Class FormUtility2
         '
         'TxtMinHrDoor
         '
-        Me.TxtMinHrDoor.Location = New System.Drawing.Point(130, 96)
+        Me.TxtMinHrDoor.Location = New System.Drawing.Point(150, 96)
         Me.TxtMinHrDoor.Name = "TxtMinHrDoor"
-        Me.TxtMinHrDoor.Size = New System.Drawing.Size(40, 20)
+        Me.TxtMinHrDoor.Size = New System.Drawing.Size(35, 20)
         Me.TxtMinHrDoor.TabIndex = 57
         Me.TxtMinHrDoor.Text = "10"
         '
@@ -701,9 +701,9 @@ Partial Class FormUtility2
         '
         'TxtTimesHrDoor
         '
-        Me.TxtTimesHrDoor.Location = New System.Drawing.Point(130, 121)
+        Me.TxtTimesHrDoor.Location = New System.Drawing.Point(150, 121)
         Me.TxtTimesHrDoor.Name = "TxtTimesHrDoor"
-        Me.TxtTimesHrDoor.Size = New System.Drawing.Size(40, 20)
+        Me.TxtTimesHrDoor.Size = New System.Drawing.Size(35, 20)
         Me.TxtTimesHrDoor.TabIndex = 59
         Me.TxtTimesHrDoor.Text = "6"
         '
@@ -951,7 +951,7 @@ Partial Class FormUtility2
         Me.GroupBox8.Controls.Add(Me.Label39)
         Me.GroupBox8.Location = New System.Drawing.Point(6, 6)
         Me.GroupBox8.Name = "GroupBox8"
-        Me.GroupBox8.Size = New System.Drawing.Size(165, 95)
+        Me.GroupBox8.Size = New System.Drawing.Size(140, 95)
         Me.GroupBox8.TabIndex = 87
         Me.GroupBox8.TabStop = False
         Me.GroupBox8.Text = "Room air"
@@ -960,47 +960,47 @@ Partial Class FormUtility2
         '
         Me.TxtPoolTdb1.Location = New System.Drawing.Point(25, 19)
         Me.TxtPoolTdb1.Name = "TxtPoolTdb1"
-        Me.TxtPoolTdb1.Size = New System.Drawing.Size(50, 20)
+        Me.TxtPoolTdb1.Size = New System.Drawing.Size(45, 20)
         Me.TxtPoolTdb1.TabIndex = 88
         Me.TxtPoolTdb1.Text = "28.0"
         '
         'Label36
         '
         Me.Label36.AutoSize = True
-        Me.Label36.Location = New System.Drawing.Point(80, 22)
+        Me.Label36.Location = New System.Drawing.Point(75, 22)
         Me.Label36.Name = "Label36"
         Me.Label36.TabIndex = 89
         Me.Label36.Text = "°C db"
         '
         'RadioButtonPool_RH1
         '
-        Me.RadioButtonPool_RH1.AutoSize = True
         Me.RadioButtonPool_RH1.Checked = True
         Me.RadioButtonPool_RH1.Location = New System.Drawing.Point(6, 46)
         Me.RadioButtonPool_RH1.Name = "RadioButtonPool_RH1"
+        Me.RadioButtonPool_RH1.Size = New System.Drawing.Size(14, 13)
         Me.RadioButtonPool_RH1.TabIndex = 90
         '
         'TxtPoolRH1
         '
         Me.TxtPoolRH1.Location = New System.Drawing.Point(25, 42)
         Me.TxtPoolRH1.Name = "TxtPoolRH1"
-        Me.TxtPoolRH1.Size = New System.Drawing.Size(50, 20)
+        Me.TxtPoolRH1.Size = New System.Drawing.Size(45, 20)
         Me.TxtPoolRH1.TabIndex = 91
         Me.TxtPoolRH1.Text = "60.0"
         '
         'Label38
         '
         Me.Label38.AutoSize = True
-        Me.Label38.Location = New System.Drawing.Point(80, 45)
+        Me.Label38.Location = New System.Drawing.Point(75, 45)
         Me.Label38.Name = "Label38"
         Me.Label38.TabIndex = 92
         Me.Label38.Text = "RH%"
         '
         'RadioButtonPool_ABS1
         '
-        Me.RadioButtonPool_ABS1.AutoSize = True
         Me.RadioButtonPool_ABS1.Location = New System.Drawing.Point(6, 69)
         Me.RadioButtonPool_ABS1.Name = "RadioButtonPool_ABS1"
+        Me.RadioButtonPool_ABS1.Size = New System.Drawing.Size(14, 13)
         Me.RadioButtonPool_ABS1.TabIndex = 93
         '
         'TxtPoolAbs1
@@ -1008,14 +1008,14 @@ Partial Class FormUtility2
         Me.TxtPoolAbs1.Location = New System.Drawing.Point(25, 65)
         Me.TxtPoolAbs1.Name = "TxtPoolAbs1"
         Me.TxtPoolAbs1.ReadOnly = True
-        Me.TxtPoolAbs1.Size = New System.Drawing.Size(50, 20)
+        Me.TxtPoolAbs1.Size = New System.Drawing.Size(45, 20)
         Me.TxtPoolAbs1.TabIndex = 94
-        Me.TxtPoolAbs1.Text = "14.31"
+        Me.TxtPoolAbs1.Text = "14.24"
         '
         'Label39
         '
         Me.Label39.AutoSize = True
-        Me.Label39.Location = New System.Drawing.Point(80, 68)
+        Me.Label39.Location = New System.Drawing.Point(75, 68)
         Me.Label39.Name = "Label39"
         Me.Label39.TabIndex = 95
         Me.Label39.Text = "g/Kg"
@@ -1036,9 +1036,9 @@ Partial Class FormUtility2
         Me.GroupBox10.Controls.Add(Me.Label52)
         Me.GroupBox10.Controls.Add(Me.Label59)
         Me.GroupBox10.Controls.Add(Me.ComboBoxPoolFunctionFactor)
-        Me.GroupBox10.Location = New System.Drawing.Point(177, 6)
+        Me.GroupBox10.Location = New System.Drawing.Point(152, 6)
         Me.GroupBox10.Name = "GroupBox10"
-        Me.GroupBox10.Size = New System.Drawing.Size(167, 150)
+        Me.GroupBox10.Size = New System.Drawing.Size(150, 150)
         Me.GroupBox10.TabIndex = 96
         Me.GroupBox10.TabStop = False
         Me.GroupBox10.Text = "Pool"
@@ -1053,16 +1053,16 @@ Partial Class FormUtility2
         '
         'TxtPoolWaterTdb1
         '
-        Me.TxtPoolWaterTdb1.Location = New System.Drawing.Point(60, 19)
+        Me.TxtPoolWaterTdb1.Location = New System.Drawing.Point(55, 19)
         Me.TxtPoolWaterTdb1.Name = "TxtPoolWaterTdb1"
-        Me.TxtPoolWaterTdb1.Size = New System.Drawing.Size(50, 20)
+        Me.TxtPoolWaterTdb1.Size = New System.Drawing.Size(45, 20)
         Me.TxtPoolWaterTdb1.TabIndex = 98
         Me.TxtPoolWaterTdb1.Text = "26.0"
         '
         'Label54
         '
         Me.Label54.AutoSize = True
-        Me.Label54.Location = New System.Drawing.Point(115, 22)
+        Me.Label54.Location = New System.Drawing.Point(105, 22)
         Me.Label54.Name = "Label54"
         Me.Label54.TabIndex = 99
         Me.Label54.Text = "°C"
@@ -1077,16 +1077,16 @@ Partial Class FormUtility2
         '
         'TxtPool_Length1
         '
-        Me.TxtPool_Length1.Location = New System.Drawing.Point(60, 44)
+        Me.TxtPool_Length1.Location = New System.Drawing.Point(55, 44)
         Me.TxtPool_Length1.Name = "TxtPool_Length1"
-        Me.TxtPool_Length1.Size = New System.Drawing.Size(50, 20)
+        Me.TxtPool_Length1.Size = New System.Drawing.Size(45, 20)
         Me.TxtPool_Length1.TabIndex = 101
         Me.TxtPool_Length1.Text = "25.0"
         '
         'Label53
         '
         Me.Label53.AutoSize = True
-        Me.Label53.Location = New System.Drawing.Point(115, 47)
+        Me.Label53.Location = New System.Drawing.Point(105, 47)
         Me.Label53.Name = "Label53"
         Me.Label53.TabIndex = 102
         Me.Label53.Text = "m"
@@ -1101,16 +1101,16 @@ Partial Class FormUtility2
         '
         'TxtPool_Width1
         '
-        Me.TxtPool_Width1.Location = New System.Drawing.Point(60, 69)
+        Me.TxtPool_Width1.Location = New System.Drawing.Point(55, 69)
         Me.TxtPool_Width1.Name = "TxtPool_Width1"
-        Me.TxtPool_Width1.Size = New System.Drawing.Size(50, 20)
+        Me.TxtPool_Width1.Size = New System.Drawing.Size(45, 20)
         Me.TxtPool_Width1.TabIndex = 104
         Me.TxtPool_Width1.Text = "12.5"
         '
         'Label58
         '
         Me.Label58.AutoSize = True
-        Me.Label58.Location = New System.Drawing.Point(115, 72)
+        Me.Label58.Location = New System.Drawing.Point(105, 72)
         Me.Label58.Name = "Label58"
         Me.Label58.TabIndex = 105
         Me.Label58.Text = "m"
@@ -1125,16 +1125,16 @@ Partial Class FormUtility2
         '
         'TxtPool_Surface1
         '
-        Me.TxtPool_Surface1.Location = New System.Drawing.Point(60, 94)
+        Me.TxtPool_Surface1.Location = New System.Drawing.Point(55, 94)
         Me.TxtPool_Surface1.Name = "TxtPool_Surface1"
         Me.TxtPool_Surface1.ReadOnly = True
-        Me.TxtPool_Surface1.Size = New System.Drawing.Size(50, 20)
+        Me.TxtPool_Surface1.Size = New System.Drawing.Size(45, 20)
         Me.TxtPool_Surface1.TabIndex = 107
         '
         'Label52
         '
         Me.Label52.AutoSize = True
-        Me.Label52.Location = New System.Drawing.Point(115, 97)
+        Me.Label52.Location = New System.Drawing.Point(105, 97)
         Me.Label52.Name = "Label52"
         Me.Label52.TabIndex = 108
         Me.Label52.Text = "m2"
@@ -1151,9 +1151,9 @@ Partial Class FormUtility2
         '
         Me.ComboBoxPoolFunctionFactor.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBoxPoolFunctionFactor.Items.AddRange(New Object() {"Calm water (0.3)", "Normal, with boards or diving (0.6)", "Lively use (1.0)", "Spillway (1.5)", "Fully agitated (2.0)", "Thermal pool, air jets and whirlpool (2.2)", "Thermal mineral pool, air jets and whirlpool (2.5)", "Water park with spiral ride (2.7)", "Large water park with wave pool (3.0)"})
-        Me.ComboBoxPoolFunctionFactor.Location = New System.Drawing.Point(40, 122)
+        Me.ComboBoxPoolFunctionFactor.Location = New System.Drawing.Point(35, 122)
         Me.ComboBoxPoolFunctionFactor.Name = "ComboBoxPoolFunctionFactor"
-        Me.ComboBoxPoolFunctionFactor.Size = New System.Drawing.Size(121, 21)
+        Me.ComboBoxPoolFunctionFactor.Size = New System.Drawing.Size(109, 21)
         Me.ComboBoxPoolFunctionFactor.TabIndex = 110
         '
         'GroupBox9
@@ -1164,7 +1164,7 @@ Partial Class FormUtility2
         Me.GroupBox9.Controls.Add(Me.Label42)
         Me.GroupBox9.Location = New System.Drawing.Point(6, 107)
         Me.GroupBox9.Name = "GroupBox9"
-        Me.GroupBox9.Size = New System.Drawing.Size(165, 75)
+        Me.GroupBox9.Size = New System.Drawing.Size(140, 75)
         Me.GroupBox9.TabIndex = 111
         Me.GroupBox9.TabStop = False
         Me.GroupBox9.Text = "Evaporation"
@@ -1203,7 +1203,7 @@ Partial Class FormUtility2
         '
         'ButtonCalcTotalLoad_Pool
         '
-        Me.ButtonCalcTotalLoad_Pool.Location = New System.Drawing.Point(244, 162)
+        Me.ButtonCalcTotalLoad_Pool.Location = New System.Drawing.Point(202, 162)
         Me.ButtonCalcTotalLoad_Pool.Name = "ButtonCalcTotalLoad_Pool"
         Me.ButtonCalcTotalLoad_Pool.Size = New System.Drawing.Size(100, 25)
         Me.ButtonCalcTotalLoad_Pool.TabIndex = 116
@@ -1211,8 +1211,7 @@ Partial Class FormUtility2
         '
         'FormUtility2
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(629, 496)
         Me.Controls.Add(Me.TabControl1)
         Me.KeyPreview = True
