@@ -177,10 +177,12 @@ Ciclo:
         Dim CurrDir As String = System.Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
         ' Coordinates below are hundredths of an inch. Document units (1/300 inch) scaled by 3 give
         ' that on every printer, also where the default unit is the device's point (Mono and CUPS).
-        ' Positions below are hundredths of an inch, as PageBounds gives them. Points scaled by 0.72
-        ' are that unit with every printer driver, also where CUPS leaves text in plain points.
-        e.Graphics.PageUnit = GraphicsUnit.Point
-        e.Graphics.ScaleTransform(0.72, 0.72)
+        ' Positions below are hundredths of an inch, as PageBounds gives them. Mono's printer graphics
+        ' size text as if that unit were a point; points scaled by 0.72 bring both to hundredths there.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then
+            e.Graphics.PageUnit = GraphicsUnit.Point
+            e.Graphics.ScaleTransform(0.72, 0.72)
+        End If
 
 
         Dim Dry As String

@@ -32,14 +32,16 @@ Public Class DatasheetTests
                    Dim main As ZalviRel.FormMain = MainWindowTests.Calculated(6, Sub(m) m.TxtProjectName.Text = "PrintTest")
                    main.PrintDocument1.PrinterSettings.PrinterName = "PDF"
                    main.PrintDocument1.Print()
-                   Dim page As String = Nothing
+                   ' The queue writes the page a little later: wait until its file stops growing.
+                   Dim page As String = Nothing, size As Long = -1
                    For wait As Integer = 1 To 100
+                       Threading.Thread.Sleep(300)
                        page = If(Directory.Exists(printed), Directory.GetFiles(printed).Except(before).FirstOrDefault(), Nothing)
-                       If page IsNot Nothing AndAlso New FileInfo(page).Length > 0 Then Exit For
-                       Threading.Thread.Sleep(200)
+                       If page Is Nothing Then Continue For
+                       If New FileInfo(page).Length = size AndAlso size > 0 Then Exit For
+                       size = New FileInfo(page).Length
                    Next
                    Assert.NotNull(page)
-                   Threading.Thread.Sleep(500)
                    AssertDatasheet(TextOf(page), main, "PrintTest")
                End Sub)
     End Sub
