@@ -175,8 +175,6 @@ Ciclo:
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Dim CurrDir As String = System.Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
-        ' Coordinates below are hundredths of an inch. Document units (1/300 inch) scaled by 3 give
-        ' that on every printer, also where the default unit is the device's point (Mono and CUPS).
         ' Positions below are hundredths of an inch, as PageBounds gives them. Mono's printer graphics
         ' size text as if that unit were a point; points scaled by 0.72 bring both to hundredths there.
         If Type.GetType("Mono.Runtime") IsNot Nothing Then
