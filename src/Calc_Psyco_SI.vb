@@ -16,8 +16,9 @@ Module Calc_Psyco_SI
         Dim R_air As Decimal = Avogadro * Boltzmann
 
         Dim Density As Double
-        ' temp arrives in °C and is shifted to kelvin here.
-        Density = press_atm / R_air / (temp + 273.15)
+        ' temp arrives in °C and is shifted to kelvin here; the molar mass of dry air, 0.0289644
+        ' kg/mol, turns mol/m³ into kg/m³.
+        Density = press_atm * 0.0289644 / R_air / (temp + 273.15)
 
         Return Density
     End Function
@@ -109,9 +110,10 @@ Module Calc_Psyco_SI
         Dim DewP As Decimal = temp
         ' Steps down 0.01 °C from temp until saturation falls below the vapour pressure. The
         ' result therefore never exceeds temp, and each degree of descent costs 100 calls to
-        ' Calc_PSat_temp.
+        ' Calc_PSat_temp. As in the RH version, -100 °C ends the loop when umid is 0.
         Do While Calc_PSat_temp(DewP) >= Formula256
             DewP = DewP - 0.01
+            If DewP <= -100 Then Exit Do
         Loop
 
         ' Truncates to hundredths, then Math.Round goes to tenths with half-to-even. So 14.257

@@ -141,7 +141,7 @@ Module Calculate_Sub
             Dim STR() As String = Split(Value, ".")
             INTERO = STR(0)
 
-            If INTERO = "-0" Then INTERO = "0"
+            If INTERO = "-0" And Val(Left(STR(1), decimali)) = 0 Then INTERO = "0"
 
             If STR(1) = "" Then
                 DECIMALE = "0"
@@ -177,7 +177,7 @@ Module Calculate_Sub
         Dim m As Decimal = (num * 10 ^ dec)
 
         If m = 0 Then
-        ElseIf (m / Math.Round(m)) = 1 Then
+        ElseIf m = Math.Round(m) Then
             Return num
         End If
 
@@ -187,12 +187,13 @@ Module Calculate_Sub
             count += 1
         Loop While (Result Mod 10) <> 0
 
-        ' Each pass drops the last digit using Math.Round's half-to-even. For example, 123450 →
-        ' 12345 → 1234 → 123 gives 1.23 for dec 2.
+        ' Each pass moves the point one place left, then Math.Round's half-to-even rounds once.
+        ' For example, 123450 → 12345 → 1234.5 → 123.45 → 123 gives 1.23 for dec 2.
         While count > dec
-            Result = Math.Round(Result / 10)
+            Result = Result / 10
             count -= 1
         End While
+        Result = Math.Round(Result)
 
         Return (Result) / (10 ^ dec)
     End Function

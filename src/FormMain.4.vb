@@ -150,7 +150,7 @@ Partial Public Class FormMain
             ' In RH mode, a derived absolute humidity above 35 g/kg forces the absolute box to
             ' 35.0 and rewrites the RH box with the value calculated here.
             If RoundValue > 35 Then
-                RoundValueRH = Truncate(Calc_RH_temp_umid_AbsDry(Val(TxtInTPro.Text), 29, PressIn) * 10 ^ 1) / 10 ^ 1
+                RoundValueRH = Truncate(Calc_RH_temp_umid_AbsDry(Val(TxtInTPro.Text), 35, PressIn) * 10 ^ 1) / 10 ^ 1
 
                 MsgBox("Absolute Humidity value out off limit Max = 35.0" & Chr(13) & " Relative Humidity will be used: " & RoundValueRH, MsgBoxStyle.Exclamation, "Inlet Process Air Relative Humidity")
                 TxtInRHPro.Text = FORMAT_NUM(Str(RoundValueRH).Trim, True, 1)

@@ -502,7 +502,9 @@ Ciclo:
         End If
         e.Graphics.DrawString(PrHeadTitle, fontHTitle, Brushes.Black, rowHead, strfmt)
 
-
+        For Each img As System.Drawing.Image In {PrImg, modImg, telImg, arCImg, arBImg, arRImg, arYImg, arOImg}
+            img.Dispose()
+        Next
     End Sub
 
 #End Region

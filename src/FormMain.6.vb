@@ -57,7 +57,7 @@ Partial Public Class FormMain
             $"{My.Application.Info.Version.Minor}" & "." & _
             $"{My.Application.Info.Version.Build}"
 
-        font = New PdfSharp.Drawing.XFont("Aria", 14, PdfSharp.Drawing.XFontStyle.Bold)
+        font = New PdfSharp.Drawing.XFont("Arial", 14, PdfSharp.Drawing.XFontStyle.Bold)
         ' The text rectangle spans x 175 to 555, which is just right of the logo ending at x 155,
         ' and is vertically centred on the logo's 62 point height.
         graphic.DrawString(Testo1, font, PdfSharp.Drawing.XBrushes.Black, _

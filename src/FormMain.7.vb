@@ -73,8 +73,8 @@ End Class
 
 ''' <summary>
 ''' PDFsharp reads font files through this resolver. Where Liberation Sans, which has Arial's metrics,
-''' is installed, it serves every family the datasheet asks for ("Arial", and "Aria"); elsewhere it
-''' answers Nothing and PDFsharp finds the font itself.
+''' is installed, it serves every family the datasheet asks for ("Arial"); elsewhere it answers
+''' Nothing and PDFsharp finds the font itself.
 ''' </summary>
 Public Class PdfFontResolver
     Implements IFontResolver

@@ -47,9 +47,13 @@ Partial Public Class FormUtility
             aus1 = Val(TxtOutQ3.Text) - Val(TxtInQ2.Text)
             TxtInQ1.Text = Calculate_Sub.FORMAT_NUM(Str(aus1).Trim, False, 0)
         End If
+        ' A zero Q3 would make the means below infinite or NaN, which no Decimal can hold.
+        If Val(TxtOutQ3.Text) = 0 Then
+            MsgBox("Insert a valid value", MsgBoxStyle.Exclamation, "Invalid selection for Air Flow")
+            Exit Sub
+        End If
         ' This is the flow-weighted mean, e.g. Tdb1=20, Q1=1000, Tdb2=30, Q2=3000 gives
-        ' (20000+90000)/4000 = 27.5. A zero Q3 makes the Double infinite or NaN, and converting it
-        ' to the Decimal aus1 throws.
+        ' (20000+90000)/4000 = 27.5.
         aus1 = (Val(TxtInTdb1.Text) * Val(TxtInQ1.Text) + Val(TxtInTdb2.Text) * Val(TxtInQ2.Text)) / Val(TxtOutQ3.Text)
 
         ' This truncates and does not round: 27.56 becomes 27.5.
@@ -67,7 +71,7 @@ Partial Public Class FormUtility
 
         Else '************SE AUMIDITA ASSOLUTA DA INPUT############
             'PROVVEDO A SISTEMARE LE UMIDITà DEI VALORI INSERIETI FUORI RANGE
-            If Int(Calc_Psyco_SI.Calc_RH_temp_umid_AbsDry(Val(TxtInTdb1.Text), Val(TxtInAbs1.Text), formulatabs_aria)) > 100 Then
+            If Calc_Psyco_SI.Calc_RH_temp_umid_AbsDry(Val(TxtInTdb1.Text), Val(TxtInAbs1.Text), formulatabs_aria) > 100 Then
                 aus1 = Math.Truncate(Calc_Psyco_SI.Calc_AbsDry_temp_umid_RH(Val(TxtInTdb1.Text), 100, formulatabs_aria) * Math.Pow(10, 2)) / Math.Pow(10, 2)
                 TxtInAbs1.Text = Calculate_Sub.FORMAT_NUM(Str(aus1).Trim, True, 2)
             End If
@@ -84,7 +88,7 @@ Partial Public Class FormUtility
 
         Else '************SE AUMIDITA ASSOLUTA DA INPUT############
             'PROVVEDO A SISTEMARE LE UMIDITà DEI VALORI INSERIETI FUORI RANGE
-            If Int(Calc_Psyco_SI.Calc_RH_temp_umid_AbsDry(Val(TxtInTdb2.Text), Val(TxtInAbs2.Text), formulatabs_aria)) > 100 Then
+            If Calc_Psyco_SI.Calc_RH_temp_umid_AbsDry(Val(TxtInTdb2.Text), Val(TxtInAbs2.Text), formulatabs_aria) > 100 Then
                 aus1 = Math.Truncate(Calc_Psyco_SI.Calc_AbsDry_temp_umid_RH(Val(TxtInTdb2.Text), 100, formulatabs_aria) * Math.Pow(10, 2)) / Math.Pow(10, 2)
                 TxtInAbs2.Text = Calculate_Sub.FORMAT_NUM(Str(aus1).Trim, True, 2)
             End If

@@ -20,7 +20,7 @@ Partial Public Class FormUtility
             TxtInAbs3.Text = FORMAT_NUM(Str(T_arr).Trim, True, 2)
         Else
             'se l'umidità relativa è 100 calcolo anche il titolo asciutto e lo scrivo 
-            If Int(Calc_RH_temp_umid_AbsDry(Val(TxtInTdb3.Text), Val(TxtInAbs3.Text), Pressure_Atm)) > 100 Then
+            If Calc_RH_temp_umid_AbsDry(Val(TxtInTdb3.Text), Val(TxtInAbs3.Text), Pressure_Atm) > 100 Then
 
                 ' Absolute humidity above saturation is cut back to its value at RH 100 before RH
                 ' is recomputed, so RH never shows above 100.
@@ -61,7 +61,7 @@ Partial Public Class FormUtility
                 Titolo4 = Val(TxtInAbs4.Text)
             End If
             'se l'umidità relativa è 100 calcolo anche il titolo asciutto e lo scrivo 
-            If Int(Calc_RH_temp_umid_AbsDry(Val(TxtInTdb4.Text), Titolo4, Pressure_Atm)) > 100 Then
+            If Calc_RH_temp_umid_AbsDry(Val(TxtInTdb4.Text), Titolo4, Pressure_Atm) > 100 Then
 
                 Dim T_res As Object = Calc_AbsDry_temp_umid_RH(Val(TxtInTdb4.Text), 100, Pressure_Atm) * 10 ^ 2
                 Dim T_arr As Decimal = Math.Truncate(T_res) / 10 ^ 2
@@ -124,6 +124,7 @@ Partial Public Class FormUtility
         myPen.StartCap = Drawing2D.LineCap.RoundAnchor
         myPen.EndCap = Drawing2D.LineCap.ArrowAnchor
         g.DrawLine(myPen, 180, 125, 220, 125)
+        myPen.Dispose()
 
     End Sub
 
@@ -147,7 +148,7 @@ Partial Public Class FormUtility
         Else
             If RadioButtonCV_ABS.Checked = True Then
                 ' Absolute humidity above saturation is cut back to its value at RH 100.
-                If Int(Calc_RH_temp_umid_AbsDry(Tdb, Val(TxtInX.Text), Pressure_Atm)) > 100 Then
+                If Calc_RH_temp_umid_AbsDry(Tdb, Val(TxtInX.Text), Pressure_Atm) > 100 Then
                     Result = Math.Truncate(Calc_AbsDry_temp_umid_RH(Tdb, 100, Pressure_Atm) * 10 ^ 2) / 10 ^ 2
                     TxtInX.Text = FORMAT_NUM(Str(Result).Trim, True, 2)
                 End If

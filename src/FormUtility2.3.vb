@@ -77,9 +77,9 @@ Partial Public Class FormUtility2
     Private Sub TxtVolRoom_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtVolRoom.Leave
         ' Val reads only a period as the decimal separator and stops at the first character it
         ' cannot parse, so "12.5 m" gives 12.5 and text with no leading number gives 0. Math.Round
-        ' rounds halves to even by default, so 2.25 becomes 2.2, not 2.3. CStr then writes the
-        ' rounded value in the current culture before FORMAT_NUM sees it.
-        TxtVolRoom.Text = FORMAT_NUM(CStr(Math.Round(Val(TxtVolRoom.Text), 1)), True, 1)
+        ' rounds halves to even by default, so 2.25 becomes 2.2, not 2.3. The rounded value is
+        ' written with a period, as FORMAT_NUM and Val expect, whatever the current culture.
+        TxtVolRoom.Text = FORMAT_NUM(Math.Round(Val(TxtVolRoom.Text), 1).ToString(Globalization.CultureInfo.InvariantCulture), True, 1)
     End Sub
 
     'Select all input on enter or click

@@ -25,10 +25,9 @@ Partial Public Class FormUtility2
             LVal = Math.Truncate(Calc_AbsDry_temp_umid_RH(Val(TxtInTdb1.Text), Val(TxtInRH1.Text), Press_atm) * 10 ^ 2) / 10 ^ 2
             TxtInAbs1.Text = FORMAT_NUM(Str(LVal).Trim, True, 2)
         Else
-            ' Int() lets computed humidity up to 100.99 pass. Above that, the absolute value is
-            ' reset to saturation at this temperature before RH is recomputed from it, so RH ends
-            ' at about 100.
-            If Int(Calc_RH_temp_umid_AbsDry(Val(TxtInTdb1.Text), Val(TxtInAbs1.Text), Press_atm)) > 100 Then
+            ' Above 100 % the absolute value is reset to saturation at this temperature before RH
+            ' is recomputed from it, so RH ends at about 100.
+            If Calc_RH_temp_umid_AbsDry(Val(TxtInTdb1.Text), Val(TxtInAbs1.Text), Press_atm) > 100 Then
                 LVal = Math.Truncate(Calc_AbsDry_temp_umid_RH(Val(TxtInTdb1.Text), 100, Press_atm) * 10 ^ 2) / 10 ^ 2
                 TxtInAbs1.Text = FORMAT_NUM(Str(LVal).Trim, True, 2)
             End If
@@ -41,7 +40,7 @@ Partial Public Class FormUtility2
             LVal = Math.Truncate(Calc_AbsDry_temp_umid_RH(Val(TxtInTdb2.Text), Val(TxtInRH2.Text), Press_atm) * 10 ^ 2) / 10 ^ 2
             TxtInAbs2.Text = FORMAT_NUM(Str(LVal).Trim, True, 2)
         Else
-            If Int(Calc_RH_temp_umid_AbsDry(Val(TxtInTdb2.Text), Val(TxtInAbs2.Text), Press_atm)) > 100 Then
+            If Calc_RH_temp_umid_AbsDry(Val(TxtInTdb2.Text), Val(TxtInAbs2.Text), Press_atm) > 100 Then
                 LVal = Math.Truncate(Calc_AbsDry_temp_umid_RH(Val(TxtInTdb2.Text), 100, Press_atm) * 10 ^ 2) / 10 ^ 2
                 TxtInAbs2.Text = FORMAT_NUM(Str(LVal).Trim, True, 2)
             End If
@@ -54,7 +53,7 @@ Partial Public Class FormUtility2
             LVal = Math.Truncate(Calc_AbsDry_temp_umid_RH(Val(TxtInTdb3.Text), Val(TxtInRH3.Text), Press_atm) * 10 ^ 2) / 10 ^ 2
             TxtInAbs3.Text = FORMAT_NUM(Str(LVal).Trim, True, 2)
         Else
-            If Int(Calc_RH_temp_umid_AbsDry(Val(TxtInTdb3.Text), Val(TxtInAbs3.Text), Press_atm)) > 100 Then
+            If Calc_RH_temp_umid_AbsDry(Val(TxtInTdb3.Text), Val(TxtInAbs3.Text), Press_atm) > 100 Then
                 LVal = Math.Truncate(Calc_AbsDry_temp_umid_RH(Val(TxtInTdb3.Text), 100, Press_atm) * 10 ^ 2) / 10 ^ 2
                 TxtInAbs3.Text = FORMAT_NUM(Str(LVal).Trim, True, 2)
             End If
@@ -207,7 +206,7 @@ Partial Public Class FormUtility2
             LVal = Math.Truncate(Calc_AbsDry_temp_umid_RH(Val(TxtPoolTdb1.Text), Val(TxtPoolRH1.Text), Press_atm) * 10 ^ 2) / 10 ^ 2
             TxtPoolAbs1.Text = FORMAT_NUM(Str(LVal).Trim, True, 2)
         Else
-            If (Int(Calc_RH_temp_umid_AbsDry(Val(TxtPoolTdb1.Text), Val(TxtPoolAbs1.Text), Press_atm)) > 100) Then
+            If (Calc_RH_temp_umid_AbsDry(Val(TxtPoolTdb1.Text), Val(TxtPoolAbs1.Text), Press_atm) > 100) Then
                 LVal = Math.Truncate(Calc_AbsDry_temp_umid_RH(Val(TxtPoolTdb1.Text), 100, Press_atm) * 10 ^ 2) / 10 ^ 2
                 TxtPoolAbs1.Text = FORMAT_NUM(Str(LVal).Trim, True, 2)
             End If
@@ -266,11 +265,11 @@ Partial Public Class FormUtility2
         Pv = PcFP * (Val(TxtPoolRH1.Text) / 100)
 
         Dim CoeffKP As Decimal
-        ' If the room vapour pressure exceeds the saturation pressure at the water temperature,
-        ' the base is negative, the power 1.2 gives NaN, and storing NaN in a Decimal throws.
+        ' If the room vapour pressure reaches the saturation pressure at the water temperature,
+        ' the water evaporates nothing and CoeffKP stays 0.
         ' Example: difference 10 gives 10^1.2 = 15.85, times 0.00541 = 0.0857, times coeff 1.5,
         ' times area 78.1 = 10.04.
-        CoeffKP = 0.00541 * (LVal - Pv) ^ 1.2
+        If LVal > Pv Then CoeffKP = 0.00541 * (LVal - Pv) ^ 1.2
         CoeffKP = CoeffKP * coeff * Val(TxtPool_Surface1.Text)
         TxtOutMax.Text = FORMAT_NUM(Str(CoeffKP).Trim, True, 2)
 

@@ -139,6 +139,15 @@ Public Class MainWindowTests
                    Assert.StartsWith("Humidity value it is supersaturated.", Ui.Messages.First())
                    Assert.InRange(Val(main.TxtInXPro.Text), 14, 15)
                    Assert.Equal("99.9", main.TxtInRHPro.Text)
+
+                   ' In RH mode a humidity above 35 g/kg is cut to 35.0 and the RH box follows it.
+                   main.RadioButtonProAir2.Checked = True
+                   main.TxtInTPro.Text = "40.0" : main.TxtInRHPro.Text = "90.0"
+                   Ui.Messages.Clear()
+                   main.ButtonCalc.PerformClick()
+                   Assert.StartsWith("Absolute Humidity value out off limit Max = 35.0", Ui.Messages.First())
+                   Assert.Equal("35.0", main.TxtInXPro.Text)
+                   Assert.InRange(CDbl(ZalviRel.Calc_AbsDry_temp_umid_RH(40, Val(main.TxtInRHPro.Text), ZalviRel.Calc_press_atm(0))), 34.9, 35.0)
                End Sub)
     End Sub
 

@@ -35,6 +35,9 @@ Public Class UtilityTests
                    form.TxtInTwb.Text = "15.1"
                    form.ButtonCalc.PerformClick()
                    Assert.Equal({"59.6", "8.68", "11.9"}, {form.TxtInRH.Text, form.TxtInX.Text, form.TxtInTdp.Text})
+
+                   ' Dry air at sea level and 20 °C weighs about 1.2 kg/m3.
+                   Assert.InRange(CDbl(ZalviRel.Calc_Density_temp_Press(20, 101325)), 1.19, 1.21)
                End Sub)
     End Sub
 
@@ -82,6 +85,11 @@ Public Class UtilityTests
                    form.ButtonCalcMix.PerformClick()
                    Assert.StartsWith("The indicated values of the output mixture air are outside the limits.", Ui.Messages.Last())
                    Assert.Equal({"--", "--", "--"}, {form.TxtOutTdb3.Text, form.TxtOutAbs3.Text, form.TxtOutRH3.Text})
+
+                   form.TxtInQ1.Text = "0" : form.TxtInQ2.Text = "0"
+                   Ui.Messages.Clear()
+                   form.ButtonCalcMix.PerformClick()
+                   Assert.Equal({"Insert a valid value"}, Ui.Messages)
                End Sub)
     End Sub
 
@@ -119,6 +127,10 @@ Public Class UtilityTests
                    form.TxtInQProcess.Text = "12.7"
                    raise(form.TxtInQProcess, "OnLeave", EventArgs.Empty)
                    Assert.Equal({"12.0", "12"}, {form.TxtInTdb1.Text, form.TxtInQProcess.Text})
+                   form.TxtInTdb1.Text = "-0.5"
+                   raise(form.TxtInTdb1, "OnLeave", EventArgs.Empty)
+                   Assert.Equal("-0.5", form.TxtInTdb1.Text)
+                   Assert.Equal({0D, 1.25D}, {ZalviRel.RoundTo(0.003D, 2), ZalviRel.RoundTo(1.2451D, 2)})
                End Sub)
     End Sub
 
@@ -165,6 +177,13 @@ Public Class UtilityTests
                    form.RadioButtonRoomTotVol.Checked = True
                    Assert.False(form.TxtVolRoom.ReadOnly)
                    Assert.True(form.TxtLenghtRoom.ReadOnly)
+                   ' The volume is written back with a period whatever the culture.
+                   Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+                   Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("it-IT")
+                   form.TxtVolRoom.Text = "75.5"
+                   GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form.TxtVolRoom, {EventArgs.Empty})
+                   Threading.Thread.CurrentThread.CurrentCulture = culture
+                   Assert.Equal("75.5", form.TxtVolRoom.Text)
                    form.TxtVolRoom.Text = "75.0"
                    form.ButtonCalcTotalLoad_Room.PerformClick()
                    Assert.Equal({"5.0", "5.0", "3.0"}, {form.TxtLenghtRoom.Text, form.TxtWidthRoom.Text, form.TxtHeightRoom.Text})
@@ -189,6 +208,11 @@ Public Class UtilityTests
                    Assert.Equal(expected, Val(form.TxtOutMax.Text), 1)
                    Assert.Equal(expected * 24, Val(form.TxtOutMax24h.Text), 0)
                    Assert.NotEqual("", form.TxtPoolAbs1.Text)
+
+                   ' Water below the room air's dew point evaporates nothing.
+                   form.TxtPoolWaterTdb1.Text = "15.0"
+                   form.ButtonCalcTotalLoad_Pool.PerformClick()
+                   Assert.Equal({"0.0", "0.0"}, {form.TxtOutMax.Text, form.TxtOutMax24h.Text})
                End Sub)
     End Sub
 
