@@ -10,6 +10,11 @@ Public Class UtilityTests
         Return ZalviRel.My.MyProject.Forms.FormUtility
     End Function
 
+    ''' <summary>Raises a box's key or focus event as typing into or leaving it would.</summary>
+    Private Shared Sub Raise(box As Control, name As String, args As EventArgs)
+        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {args})
+    End Sub
+
     Private Shared Function Utility2() As ZalviRel.FormUtility2
         Dim main As ZalviRel.FormMain = Ui.MainWindow()
         ZalviRel.My.MyProject.Forms.FormUtility2 = Nothing
@@ -112,23 +117,20 @@ Public Class UtilityTests
 
     <Fact>
     Public Sub BoxesFilterKeysAndFormatOnLeave()
-        Dim raise = Sub(box As Control, name As String, args As EventArgs)
-                        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {args})
-                    End Sub
         Ui.Run(Sub()
                    Dim form As ZalviRel.FormUtility = Utility1()
                    Dim letter As New KeyPressEventArgs("a"c), digit As New KeyPressEventArgs("5"c), point As New KeyPressEventArgs("."c)
-                   raise(form.TxtInTdb1, "OnKeyPress", letter)
-                   raise(form.TxtInTdb1, "OnKeyPress", digit)
-                   raise(form.TxtInQ1, "OnKeyPress", point)
+                   Raise(form.TxtInTdb1, "OnKeyPress", letter)
+                   Raise(form.TxtInTdb1, "OnKeyPress", digit)
+                   Raise(form.TxtInQ1, "OnKeyPress", point)
                    Assert.Equal({ChrW(0), "5"c, ChrW(0)}, {letter.KeyChar, digit.KeyChar, point.KeyChar})
                    form.TxtInTdb1.Text = "12"
-                   raise(form.TxtInTdb1, "OnLeave", EventArgs.Empty)
+                   Raise(form.TxtInTdb1, "OnLeave", EventArgs.Empty)
                    form.TxtInQProcess.Text = "12.7"
-                   raise(form.TxtInQProcess, "OnLeave", EventArgs.Empty)
+                   Raise(form.TxtInQProcess, "OnLeave", EventArgs.Empty)
                    Assert.Equal({"12.0", "12"}, {form.TxtInTdb1.Text, form.TxtInQProcess.Text})
                    form.TxtInTdb1.Text = "-0.5"
-                   raise(form.TxtInTdb1, "OnLeave", EventArgs.Empty)
+                   Raise(form.TxtInTdb1, "OnLeave", EventArgs.Empty)
                    Assert.Equal("-0.5", form.TxtInTdb1.Text)
                    Assert.Equal({0D, 1.25D}, {ZalviRel.RoundTo(0.003D, 2), ZalviRel.RoundTo(1.2451D, 2)})
                End Sub)
@@ -181,7 +183,7 @@ Public Class UtilityTests
                    Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
                    Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("it-IT")
                    form.TxtVolRoom.Text = "75.5"
-                   GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form.TxtVolRoom, {EventArgs.Empty})
+                   Raise(form.TxtVolRoom, "OnLeave", EventArgs.Empty)
                    Threading.Thread.CurrentThread.CurrentCulture = culture
                    Assert.Equal("75.5", form.TxtVolRoom.Text)
                    form.TxtVolRoom.Text = "75.0"
