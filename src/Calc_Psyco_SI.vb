@@ -92,26 +92,26 @@ Module Calc_Psyco_SI
 
         Dim Avogadro As Decimal = 602214179000000000000000D
         Dim Boltzmann As Decimal = 0.0000000000000000000000138065D
-        Dim Se As Decimal = 18.01534
-        Dim Calore_spec_vap_umid As Decimal = 28.9644
+        Dim Molar_mass_water As Decimal = 18.01534
+        Dim Molar_mass_air As Decimal = 28.9644
         Dim R_air As Decimal = Avogadro * Boltzmann
-        Dim Formula256 As Decimal
+        Dim Pvap As Decimal
         Dim Pwat As Decimal = Calc_PSat_temp(temp)
 
-        ' Using Se and Calore_spec_vap_umid as the molar masses of water and dry air, this turns
+        ' With the molar masses of water and dry air, this turns
         ' specific humidity into vapour mole fraction. For example, 10 g/kg gives 28.9644 /
         ' 1812.48 ≈ 0.01598.
-        Dim Frac_vap As Decimal = Calore_spec_vap_umid / (Calore_spec_vap_umid - (Se * (1 - (1000.0 / umid))))
+        Dim Frac_vap As Decimal = Molar_mass_air / (Molar_mass_air - (Molar_mass_water * (1 - (1000.0 / umid))))
 
         ' Mole fraction times total pressure in hPa is the vapour pressure. At 101325 Pa, 0.01598
         ' gives about 16.19 hPa.
-        Formula256 = (Frac_vap) * (press_atm / 100)
+        Pvap = (Frac_vap) * (press_atm / 100)
 
         Dim DewP As Decimal = temp
         ' Steps down 0.01 °C from temp until saturation falls below the vapour pressure. The
         ' result therefore never exceeds temp, and each degree of descent costs 100 calls to
         ' Calc_PSat_temp. As in the RH version, -100 °C ends the loop when umid is 0.
-        Do While Calc_PSat_temp(DewP) >= Formula256
+        Do While Calc_PSat_temp(DewP) >= Pvap
             DewP = DewP - 0.01
             If DewP <= -100 Then Exit Do
         Loop
@@ -133,8 +133,8 @@ Module Calc_Psyco_SI
 
         Dim Avogadro As Decimal = 602214179000000000000000D
         Dim Boltzmann As Decimal = 0.0000000000000000000000138065D
-        Dim Se As Decimal = 18.01534
-        Dim Calore_spec_vap_umid As Decimal = 28.9644
+        Dim Molar_mass_water As Decimal = 18.01534
+        Dim Molar_mass_air As Decimal = 28.9644
         Dim R_air As Decimal = Avogadro * Boltzmann
         Dim Pwat As Decimal = Calc_PSat_temp(temp)
         Dim Pvap As Decimal = (Pwat * umid) / 100
@@ -165,16 +165,16 @@ Module Calc_Psyco_SI
 
         Dim Avogadro As Decimal = 602214179000000000000000D
         Dim Boltzmann As Decimal = 0.0000000000000000000000138065D
-        Dim Se As Decimal = 18.01534
-        Dim Calore_spec_vap_umid As Decimal = 28.9644
+        Dim Molar_mass_water As Decimal = 18.01534
+        Dim Molar_mass_air As Decimal = 28.9644
         Dim R_air As Decimal = Avogadro * Boltzmann
         Dim Pwat As Decimal = Calc_PSat_temp(temp)
         Dim Pvap As Decimal = (Pwat * umid) / 100
         ' Vapour pressure over total pressure, both in hPa, gives the vapour mole fraction.
-        Dim Calcolo1 As Decimal = Pvap / (press_atm / 100)
+        Dim Frac_vap As Decimal = Pvap / (press_atm / 100)
         ' Converts mole fraction to the mass fraction of vapour in moist air, using the two molar
         ' masses.
-        Dim Imp_parz_vapor As Decimal = (Calcolo1 * Se) / ((Calcolo1 * Se) + ((1.0 - Calcolo1) * Calore_spec_vap_umid))
+        Dim Imp_parz_vapor As Decimal = (Frac_vap * Molar_mass_water) / ((Frac_vap * Molar_mass_water) + ((1.0 - Frac_vap) * Molar_mass_air))
         ' Converts from mass per kg of moist air to mass per kg of dry air: q / (1 − q).
         Dim X As Decimal = Imp_parz_vapor / (1 - Imp_parz_vapor)
 
@@ -191,13 +191,13 @@ Module Calc_Psyco_SI
 
         Dim Avogadro As Decimal = 602214179000000000000000D
         Dim Boltzmann As Decimal = 0.0000000000000000000000138065D
-        Dim Se As Decimal = 18.01534
-        Dim Calore_spec_vap_umid As Decimal = 28.9644
+        Dim Molar_mass_water As Decimal = 18.01534
+        Dim Molar_mass_air As Decimal = 28.9644
         Dim R_air As Decimal = Avogadro * Boltzmann
         Dim Pwat As Decimal = Calc_PSat_temp(temp)
         Dim Pvap As Decimal = (Pwat * umid) / 100
-        Dim Calcolo1 As Decimal = Pvap / (press_atm / 100)
-        Dim Imp_parz_vapor As Decimal = (Calcolo1 * Se) / ((Calcolo1 * Se) + ((1.0 - Calcolo1) * Calore_spec_vap_umid))
+        Dim Frac_vap As Decimal = Pvap / (press_atm / 100)
+        Dim Imp_parz_vapor As Decimal = (Frac_vap * Molar_mass_water) / ((Frac_vap * Molar_mass_water) + ((1.0 - Frac_vap) * Molar_mass_air))
         Dim X As Decimal = Imp_parz_vapor
 
         Calc_AbsWet_temp_umid_RH = X * 1000
@@ -212,14 +212,14 @@ Module Calc_Psyco_SI
 
         Dim Avogadro As Decimal = 602214179000000000000000D
         Dim Boltzmann As Decimal = 0.0000000000000000000000138065D
-        Dim Se As Decimal = 18.01534
-        Dim Calore_spec_vap_umid As Decimal = 28.9644
+        Dim Molar_mass_water As Decimal = 18.01534
+        Dim Molar_mass_air As Decimal = 28.9644
         Dim R_air As Decimal = Avogadro * Boltzmann
         ' Converts to g per kg of moist air, the basis the mole-fraction formula expects. For
         ' example, 7.26 becomes 7.21.
         Dim Imp_parz_vapor As Decimal = umid / (1 + (umid / 1000))
 
-        Dim Frac_vap As Decimal = Calore_spec_vap_umid / (Calore_spec_vap_umid - (Se * (1 - (1000.0 / Imp_parz_vapor))))
+        Dim Frac_vap As Decimal = Molar_mass_air / (Molar_mass_air - (Molar_mass_water * (1 - (1000.0 / Imp_parz_vapor))))
 
         Dim Pwat As Decimal = Calc_PSat_temp(temp)
         Dim Pvap As Decimal = (Frac_vap) * (press_atm / 100)
@@ -235,11 +235,11 @@ Module Calc_Psyco_SI
 
         Dim Avogadro As Decimal = 602214179000000000000000D
         Dim Boltzmann As Decimal = 0.0000000000000000000000138065D
-        Dim Se As Decimal = 18.01534
-        Dim Calore_spec_vap_umid As Decimal = 28.9644
+        Dim Molar_mass_water As Decimal = 18.01534
+        Dim Molar_mass_air As Decimal = 28.9644
         Dim R_air As Decimal = Avogadro * Boltzmann
 
-        Dim Frac_vap As Decimal = Calore_spec_vap_umid / (Calore_spec_vap_umid - (Se * (1 - (1000.0 / umid))))
+        Dim Frac_vap As Decimal = Molar_mass_air / (Molar_mass_air - (Molar_mass_water * (1 - (1000.0 / umid))))
 
         Dim Pwat As Decimal = Calc_PSat_temp(temp)
         Dim Pvap As Decimal = (Frac_vap) * (press_atm / 100)
@@ -308,34 +308,34 @@ Module Calc_Psyco_SI
     Public Function Calc_Twb_Tdb_RH_Pres(temp As Decimal,
                                     umid As Decimal,
                                     press_atm As Decimal)
-        Dim Tempo1 As Decimal = Calc_AbsDry_temp_umid_RH(temp, umid, press_atm)
+        Dim Abs_target As Decimal = Calc_AbsDry_temp_umid_RH(temp, umid, press_atm)
         Dim Criterio_Conv = 0.00001
-        Dim Tempo_convergenza As Decimal
-        Dim Tempo_Acceler As Decimal
-        Dim Tempo1_NewUmid2 As Decimal
-        Dim Passata As Decimal
+        Dim Abs_guess As Decimal
+        Dim Slope As Decimal
+        Dim Abs_below As Decimal
+        Dim Twb As Decimal
 
-        ' Tempo1 is the divisor in the relative error below, and a Decimal zero there would throw.
-        If Tempo1 = 0 Then Tempo1 = 0.0001
+        ' Abs_target is the divisor in the relative error below, and a Decimal zero there would throw.
+        If Abs_target = 0 Then Abs_target = 0.0001
         ' Starts at the dry bulb, which is the wet bulb's upper limit.
-        Passata = temp
-        Tempo_convergenza = Calc_Abs_temp_db_temp_wb(temp, Passata, press_atm)
+        Twb = temp
+        Abs_guess = Calc_Abs_temp_db_temp_wb(temp, Twb, press_atm)
 
-        Do While Math.Abs((Tempo_convergenza - Tempo1) / Tempo1) > Criterio_Conv
+        Do While Math.Abs((Abs_guess - Abs_target) / Abs_target) > Criterio_Conv
 
-            Tempo1_NewUmid2 = Calc_Abs_temp_db_temp_wb(temp, (Passata - 0.001), press_atm)
+            Abs_below = Calc_Abs_temp_db_temp_wb(temp, (Twb - 0.001), press_atm)
             ' Estimates the slope from a backward difference 0.001 °C below the current guess.
-            Tempo_Acceler = ((Tempo_convergenza - Tempo1_NewUmid2) / 0.001)
+            Slope = ((Abs_guess - Abs_below) / 0.001)
 
             ' A flat slope, as when both samples are clamped to 0, would make the next step divide
             ' by zero.
-            If Tempo_Acceler = 0 Then Exit Do
-            Passata = Passata - ((Tempo_convergenza - Tempo1) / Tempo_Acceler)
-            Tempo_convergenza = Calc_Abs_temp_db_temp_wb(temp, Passata, press_atm)
+            If Slope = 0 Then Exit Do
+            Twb = Twb - ((Abs_guess - Abs_target) / Slope)
+            Abs_guess = Calc_Abs_temp_db_temp_wb(temp, Twb, press_atm)
 
         Loop
 
-        Return Passata
+        Return Twb
     End Function
 
     ''' <summary>

@@ -417,7 +417,7 @@ Partial Public Class FormMain
     ''' wrapping at the end. This handler only sees keys typed into child controls when the form's
     ''' KeyPreview is on.
     ''' </summary>
-    Private Sub Form1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
+    Private Sub FormMain_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         Select Case Asc(e.KeyChar)
             Case 13
                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)

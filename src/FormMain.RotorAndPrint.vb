@@ -199,7 +199,7 @@ Ciclo:
         Dim footerX As Integer = 0
         Dim yLeft As Integer
         Dim rActSteam As String
-        Dim yRight As Integer
+        Dim xImage As Integer
         Dim strfmt As StringFormat
         Dim rowHead As RectangleF
         strfmt = New StringFormat
@@ -370,27 +370,27 @@ Ciclo:
 
         ' Centres the model picture in the area right of x = Left + 420. With width 827, Left 0
         ' and modLarg 200, (827 - 420 - 200) / 2 + 420 = 523.5, which CInt rounds to 524.
-        yRight = CInt(((e.PageBounds.Width - (e.PageBounds.Left + 420) - modLarg) / 2) + e.PageBounds.Left + 420)
-        e.Graphics.DrawImage(modImg, yRight, 200, modLarg, modAlt)
-        ' yRight is reused here as the left edge of the centred frame picture. The arrows below
+        xImage = CInt(((e.PageBounds.Width - (e.PageBounds.Left + 420) - modLarg) / 2) + e.PageBounds.Left + 420)
+        e.Graphics.DrawImage(modImg, xImage, 200, modLarg, modAlt)
+        ' xImage is reused here as the left edge of the centred frame picture. The arrows below
         ' are positioned from it.
-        yRight = CInt(((e.PageBounds.Width - telLarg) / 2) - 5)
-        e.Graphics.DrawImage(telImg, yRight, 570, telLarg, telAlt)
+        xImage = CInt(((e.PageBounds.Width - telLarg) / 2) - 5)
+        e.Graphics.DrawImage(telImg, xImage, 570, telLarg, telAlt)
 
         ' Indices 0 and 1 have no separate regeneration inlet. They get an orange arrow instead of
         ' yellow and no red regeneration arrow.
         If ComboBoxModel.SelectedIndex < 2 Then
-            e.Graphics.DrawImage(arOImg, (yRight - 50), 640)
+            e.Graphics.DrawImage(arOImg, (xImage - 50), 640)
         Else
-            e.Graphics.DrawImage(arYImg, (yRight - 50), 640)
+            e.Graphics.DrawImage(arYImg, (xImage - 50), 640)
         End If
 
         If ComboBoxModel.SelectedIndex > 1 Then
-            e.Graphics.DrawImage(arRImg, yRight + telLarg + 10, 640)
+            e.Graphics.DrawImage(arRImg, xImage + telLarg + 10, 640)
         End If
 
-        e.Graphics.DrawImage(arCImg, yRight - 50, 730)
-        e.Graphics.DrawImage(arBImg, yRight + telLarg + 10, 730)
+        e.Graphics.DrawImage(arCImg, xImage - 50, 730)
+        e.Graphics.DrawImage(arBImg, xImage + telLarg + 10, 730)
 
         'Calculation Result
         rowHead = New RectangleF(headerX, headerY + 370, e.PageBounds.Width - headerX - 60, 20)

@@ -9,15 +9,14 @@ Partial Public Class FormMain
   Inherits System.Windows.Forms.Form
 
   'Utility Forms
-#Region "Utility Form (ProjectPartSize, MotorSoftStarter, MS, DiffusionTube)"
+#Region "Utility Form"
   Private Sub ButtonUtility_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonUtility.Click
     ' This opens the shared default instance, so clicking again reuses the same window.
     FormUtility.Show()
   End Sub
 
 
-  'Form1 utility Form2(staticlines,stack) 추가
-#Region "Utility Form2 (StaticLines, StackConnector)"
+#Region "Utility Form2"
   Private Sub ButtonUtility2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonUtility2.Click
     FormUtility2.Show()
   End Sub

@@ -5,9 +5,9 @@ Partial Public Class FormUtility
     Private Sub ButtonCalcProcess_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         Dim Pressure_Atm As Integer = Calc_press_atm(ChangeAltitude.Value)
-        Dim Enthample As Decimal
-        Dim Enthample2 As Decimal
-        Dim Temp_dens As Decimal
+        Dim Enthalpy3 As Decimal
+        Dim Enthalpy4 As Decimal
+        Dim Density As Decimal
         Dim Result As Decimal
 
 
@@ -85,32 +85,32 @@ Partial Public Class FormUtility
         If Val(TxtInTdb3.Text) > Val(TxtInTdb4.Text) Then
             'Rinfresco (t4<t3)
             PictureBox1.Image = My.Resources.Freccia_Blue_right
-            Enthample = Calc_Enthalpy_Tdb_Abs(Val(TxtInTdb3.Text), Val(TxtInAbs3.Text))
-            Enthample2 = Calc_Enthalpy_Tdb_Abs(Val(TxtInTdb4.Text), Val(TxtInAbs4.Text))
+            Enthalpy3 = Calc_Enthalpy_Tdb_Abs(Val(TxtInTdb3.Text), Val(TxtInAbs3.Text))
+            Enthalpy4 = Calc_Enthalpy_Tdb_Abs(Val(TxtInTdb4.Text), Val(TxtInAbs4.Text))
 
         ElseIf Val(TxtInTdb3.Text) < Val(TxtInTdb4.Text) Then
             'Riscaldamento(t3<t4)
             PictureBox1.Image = My.Resources.Freccia_Rossa_right
-            Enthample = Calc_Enthalpy_Tdb_Abs(Val(TxtInTdb3.Text), Val(TxtInAbs3.Text))
-            Enthample2 = Calc_Enthalpy_Tdb_Abs(Val(TxtInTdb4.Text), Val(TxtInAbs4.Text))
+            Enthalpy3 = Calc_Enthalpy_Tdb_Abs(Val(TxtInTdb3.Text), Val(TxtInAbs3.Text))
+            Enthalpy4 = Calc_Enthalpy_Tdb_Abs(Val(TxtInTdb4.Text), Val(TxtInAbs4.Text))
         Else
             'stesse temperature ,deumidificazione e mancano altri dati 
             PictureBox1.Image = My.Resources.Freccia_Blue_right
         End If
 
         'densità aria
-        Temp_dens = Calc_Density_temp_umid_RH(Val(TxtInTdb3.Text), Val(TxtInAbs3.Text), Pressure_Atm)
+        Density = Calc_Density_temp_umid_RH(Val(TxtInTdb3.Text), Val(TxtInAbs3.Text), Pressure_Atm)
         ' Temperatures being equal leaves both enthalpies at zero, so power shows 0. Example:
         ' enthalpy rise 10, airflow 1000, density 1.2 gives 10*1000*1.2/3600 = 3.3. Positive is
         ' heating, negative cooling.
-        Result = (Enthample2 - Enthample) * Val(TxtInQProcess.Text) * Temp_dens / 3600
+        Result = (Enthalpy4 - Enthalpy3) * Val(TxtInQProcess.Text) * Density / 3600
         TxtPowerProcess.Text = FORMAT_NUM(Str(Result).Trim, True, 1)
 
 
         ' Example: absolute humidity falling by 2, airflow 1000, density 1.2 gives
         ' -2*1000*1.2/1000 = -2.4. Negative means moisture removed. Density is taken at point 3
         ' for both results.
-        Result = (Val(TxtInAbs4.Text) - Val(TxtInAbs3.Text)) * Val(TxtInQProcess.Text) * Temp_dens / 1000
+        Result = (Val(TxtInAbs4.Text) - Val(TxtInAbs3.Text)) * Val(TxtInQProcess.Text) * Density / 1000
         TxtCapacityProcess.Text = FORMAT_NUM(Str(Result).Trim, True, 1)
 
     End Sub

@@ -12,7 +12,7 @@ Partial Public Class FormUtility
     ''' absolute humidity, and the mix temperature, absolute humidity and RH are computed.
     ''' </summary>
     Private Sub ButtonCalcMix_Click(sender As Object, e As EventArgs)
-        Dim formulatabs_aria As Integer
+        Dim Pressure_Atm As Integer
         Dim aus1 As Decimal
         ' Val turns a Boolean into a nonzero number when True, and Math.Abs makes each checked box
         ' count as 1, so the sum is the number of known flows.
@@ -21,7 +21,7 @@ Partial Public Class FormUtility
             Exit Sub
         End If
         '****************CALCOLO ABS DRY ARIA GENERICA************************
-        formulatabs_aria = Calc_Psyco_SI.Calc_press_atm(ChangeAltitude.Value) ' Converto direttamente il valore di altitude che è già in metri
+        Pressure_Atm = Calc_Psyco_SI.Calc_press_atm(ChangeAltitude.Value) ' Converto direttamente il valore di altitude che è già in metri
         '************************************************CALCOLO AUS3 E TDB3************************
         '*********PROVO PRIMA AD AGGIORNARE L'ARIA PRIMARIA DALLA SECONDARIA E POI LE SOMMO PER FARE IN INPUT L'ARIA3
         If CheckBoxQ1.Checked And CheckBoxQ2.Checked Then
@@ -66,16 +66,16 @@ Partial Public Class FormUtility
             If Val(TxtInRH1.Text) > 100 Then
                 TxtInRH1.Text = Calculate_Sub.FORMAT_NUM(Str(100).Trim, True, 1)
             End If
-            aus1 = Math.Truncate(Calc_Psyco_SI.Calc_AbsDry_temp_umid_RH(Val(TxtInTdb1.Text), Val(TxtInRH1.Text), formulatabs_aria) * Math.Pow(10, 2)) / Math.Pow(10, 2)
+            aus1 = Math.Truncate(Calc_Psyco_SI.Calc_AbsDry_temp_umid_RH(Val(TxtInTdb1.Text), Val(TxtInRH1.Text), Pressure_Atm) * Math.Pow(10, 2)) / Math.Pow(10, 2)
             TxtInAbs1.Text = Calculate_Sub.FORMAT_NUM(Str(aus1).Trim, True, 2)
 
         Else '************SE AUMIDITA ASSOLUTA DA INPUT############
             'PROVVEDO A SISTEMARE LE UMIDITà DEI VALORI INSERIETI FUORI RANGE
-            If Calc_Psyco_SI.Calc_RH_temp_umid_AbsDry(Val(TxtInTdb1.Text), Val(TxtInAbs1.Text), formulatabs_aria) > 100 Then
-                aus1 = Math.Truncate(Calc_Psyco_SI.Calc_AbsDry_temp_umid_RH(Val(TxtInTdb1.Text), 100, formulatabs_aria) * Math.Pow(10, 2)) / Math.Pow(10, 2)
+            If Calc_Psyco_SI.Calc_RH_temp_umid_AbsDry(Val(TxtInTdb1.Text), Val(TxtInAbs1.Text), Pressure_Atm) > 100 Then
+                aus1 = Math.Truncate(Calc_Psyco_SI.Calc_AbsDry_temp_umid_RH(Val(TxtInTdb1.Text), 100, Pressure_Atm) * Math.Pow(10, 2)) / Math.Pow(10, 2)
                 TxtInAbs1.Text = Calculate_Sub.FORMAT_NUM(Str(aus1).Trim, True, 2)
             End If
-            aus1 = Math.Truncate(Calc_Psyco_SI.Calc_RH_temp_umid_AbsDry(Val(TxtInTdb1.Text), Val(TxtInAbs1.Text), formulatabs_aria) * Math.Pow(10, 1)) / Math.Pow(10, 1)
+            aus1 = Math.Truncate(Calc_Psyco_SI.Calc_RH_temp_umid_AbsDry(Val(TxtInTdb1.Text), Val(TxtInAbs1.Text), Pressure_Atm) * Math.Pow(10, 1)) / Math.Pow(10, 1)
             TxtInRH1.Text = Calculate_Sub.FORMAT_NUM(Str(aus1).Trim, True, 1)
         End If
         '*************STESSE COSE ANCHE PER L'ARIA2********************************
@@ -83,16 +83,16 @@ Partial Public Class FormUtility
             If Val(TxtInRH2.Text) > 100 Then
                 TxtInRH2.Text = Calculate_Sub.FORMAT_NUM(Str(100).Trim, True, 1)
             End If
-            aus1 = Math.Truncate(Calc_Psyco_SI.Calc_AbsDry_temp_umid_RH(Val(TxtInTdb2.Text), Val(TxtInRH2.Text), formulatabs_aria) * Math.Pow(10, 2)) / Math.Pow(10, 2)
+            aus1 = Math.Truncate(Calc_Psyco_SI.Calc_AbsDry_temp_umid_RH(Val(TxtInTdb2.Text), Val(TxtInRH2.Text), Pressure_Atm) * Math.Pow(10, 2)) / Math.Pow(10, 2)
             TxtInAbs2.Text = Calculate_Sub.FORMAT_NUM(Str(aus1).Trim, True, 2)
 
         Else '************SE AUMIDITA ASSOLUTA DA INPUT############
             'PROVVEDO A SISTEMARE LE UMIDITà DEI VALORI INSERIETI FUORI RANGE
-            If Calc_Psyco_SI.Calc_RH_temp_umid_AbsDry(Val(TxtInTdb2.Text), Val(TxtInAbs2.Text), formulatabs_aria) > 100 Then
-                aus1 = Math.Truncate(Calc_Psyco_SI.Calc_AbsDry_temp_umid_RH(Val(TxtInTdb2.Text), 100, formulatabs_aria) * Math.Pow(10, 2)) / Math.Pow(10, 2)
+            If Calc_Psyco_SI.Calc_RH_temp_umid_AbsDry(Val(TxtInTdb2.Text), Val(TxtInAbs2.Text), Pressure_Atm) > 100 Then
+                aus1 = Math.Truncate(Calc_Psyco_SI.Calc_AbsDry_temp_umid_RH(Val(TxtInTdb2.Text), 100, Pressure_Atm) * Math.Pow(10, 2)) / Math.Pow(10, 2)
                 TxtInAbs2.Text = Calculate_Sub.FORMAT_NUM(Str(aus1).Trim, True, 2)
             End If
-            aus1 = Math.Truncate(Calc_Psyco_SI.Calc_RH_temp_umid_AbsDry(Val(TxtInTdb2.Text), Val(TxtInAbs2.Text), formulatabs_aria) * Math.Pow(10, 1)) / Math.Pow(10, 1)
+            aus1 = Math.Truncate(Calc_Psyco_SI.Calc_RH_temp_umid_AbsDry(Val(TxtInTdb2.Text), Val(TxtInAbs2.Text), Pressure_Atm) * Math.Pow(10, 1)) / Math.Pow(10, 1)
             TxtInRH2.Text = Calculate_Sub.FORMAT_NUM(Str(aus1).Trim, True, 1)
         End If
         ' This reads the humidity boxes back as text, so both streams must be normalised above
@@ -104,12 +104,12 @@ Partial Public Class FormUtility
 
         ' RH3 comes from the truncated values shown in the boxes, not from the unrounded mix
         ' results.
-        aus1 = Math.Truncate(Calc_Psyco_SI.Calc_RH_temp_umid_AbsDry(Val(TxtOutTdb3.Text), Val(TxtOutAbs3.Text), formulatabs_aria) * Math.Pow(10, 1)) / Math.Pow(10, 1)
+        aus1 = Math.Truncate(Calc_Psyco_SI.Calc_RH_temp_umid_AbsDry(Val(TxtOutTdb3.Text), Val(TxtOutAbs3.Text), Pressure_Atm) * Math.Pow(10, 1)) / Math.Pow(10, 1)
 
         TxtOutRH3.Text = Calculate_Sub.FORMAT_NUM(Str(aus1).Trim, True, 1)
 
         '*****Gestione dei limiti co lle possibili soluzioni totalmente sbagliate
-        If Int(Calc_Psyco_SI.Calc_RH_temp_umid_AbsDry(Val(TxtOutTdb3.Text), Val(TxtOutAbs3.Text), formulatabs_aria)) > 100 Then
+        If Int(Calc_Psyco_SI.Calc_RH_temp_umid_AbsDry(Val(TxtOutTdb3.Text), Val(TxtOutAbs3.Text), Pressure_Atm)) > 100 Then
             MsgBox("The indicated values of the output mixture air are outside the limits." & vbCrLf & "Change the input values to be within the permitted limits.", MsgBoxStyle.Exclamation, "Warning!")
             TxtOutTdb3.Text = "--"
             TxtOutAbs3.Text = "--"

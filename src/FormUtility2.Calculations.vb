@@ -10,8 +10,8 @@ Partial Public Class FormUtility2
         Dim LoadPeople As Decimal
         Dim CoeffPackWall As Decimal
         Dim CoeffPackDoor As Decimal
-        Dim TotalMoistLoad As Decimal
-        Dim TotalMoistLoadwEsternalAir As Decimal
+        Dim TotalVentilationOutdoor As Decimal
+        Dim TotalVentilationRooms As Decimal
 
         ' Press_atm is an Integer, so any fraction from the conversion is rounded away before
         ' every humidity step.
@@ -148,7 +148,7 @@ Partial Public Class FormUtility2
             CoeffPackDoor = 0.0
         End If
 
-        TotalMoistLoad = (Val(TxtMechanicalVent.Text) + CDbl(HOuttest) + CDbl(FG_door)) * CDbl(CoeffPackWall) + (mAria * CoeffPackDoor)
+        TotalVentilationOutdoor = (Val(TxtMechanicalVent.Text) + CDbl(HOuttest) + CDbl(FG_door)) * CDbl(CoeffPackWall) + (mAria * CoeffPackDoor)
 
         If ComboBoxPositionWall.SelectedIndex = 0 Then
             CoeffPackWall = 0.0
@@ -162,14 +162,14 @@ Partial Public Class FormUtility2
             CoeffPackDoor = 1.0
         End If
 
-        TotalMoistLoadwEsternalAir = (Val(TxtMechanicalVent.Text) + CDbl(HOuttest) + CDbl(FG_door)) * CDbl(CoeffPackWall) + (mAria * CoeffPackDoor)
+        TotalVentilationRooms = (Val(TxtMechanicalVent.Text) + CDbl(HOuttest) + CDbl(FG_door)) * CDbl(CoeffPackWall) + (mAria * CoeffPackDoor)
 
         ' Condition 2 is subtracted in both terms, condition 1 pairs with the outdoor flow and
         ' condition 3 with the surrounding-room flow. Example: 500 m3/h with a difference of 4
         ' gives 500×4×1.2/1000 = 2.4. A negative difference lowers the total, since nothing clamps
         ' it.
-        LVal = (TotalMoistLoad * (Val(TxtInAbs1.Text) - Val(TxtInAbs2.Text)) _
-                + TotalMoistLoadwEsternalAir * (Val(TxtInAbs3.Text) - Val(TxtInAbs2.Text))) * 1.2 / 1000
+        LVal = (TotalVentilationOutdoor * (Val(TxtInAbs1.Text) - Val(TxtInAbs2.Text)) _
+                + TotalVentilationRooms * (Val(TxtInAbs3.Text) - Val(TxtInAbs2.Text))) * 1.2 / 1000
         TxtTotalLoadVentilation.Text = FORMAT_NUM(Str(LVal).Trim, True, 1)
 
         'calcolo carico umidità totale del locale
@@ -178,8 +178,8 @@ Partial Public Class FormUtility2
         ' Concatenating a Decimal follows the current culture and may give a comma, so it is
         ' replaced to keep a dot.
         Label_TotalMoistureLoad.Text = Replace("Total moisture load: " & RPO & " Kg/h", ",", ".")
-        Label_TotalVentilation1.Text = "Total ventilation from outdoor: " & Math.Round(TotalMoistLoad, 0) & " m3/h"
-        Label_TotalVentilation2.Text = "Total ventilation from surrounding rooms: " & Math.Round(TotalMoistLoadwEsternalAir, 0) & " m3/h"
+        Label_TotalVentilation1.Text = "Total ventilation from outdoor: " & Math.Round(TotalVentilationOutdoor, 0) & " m3/h"
+        Label_TotalVentilation2.Text = "Total ventilation from surrounding rooms: " & Math.Round(TotalVentilationRooms, 0) & " m3/h"
 
         'avverte dell'aria necessaria attraverso l'apertura
         If FG_door > 0 Then
