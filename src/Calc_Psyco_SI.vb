@@ -4,8 +4,7 @@ Module Calc_Psyco_SI
     ''' about 89875. Above about 44330 m the base turns negative and Math.Pow returns NaN.
     ''' </summary>
     Public Function Calc_press_atm(altitude As Integer)
-        Dim press_atm = 101325 * (Math.Pow((1 - (0.0000225577 * altitude)), 5.2559))
-        Return press_atm
+        Return 101325 * (Math.Pow((1 - (0.0000225577 * altitude)), 5.2559))
     End Function
 
     Public Function Calc_Density_temp_Press(temp As Decimal,
@@ -15,12 +14,9 @@ Module Calc_Psyco_SI
         ' The product is about 8.3145, the molar gas constant in J/(mol·K).
         Dim R_air As Decimal = Avogadro * Boltzmann
 
-        Dim Density As Double
         ' temp arrives in °C and is shifted to kelvin here; the molar mass of dry air, 0.0289644
         ' kg/mol, turns mol/m³ into kg/m³.
-        Density = press_atm * 0.0289644 / R_air / (temp + 273.15)
-
-        Return Density
+        Return press_atm * 0.0289644 / R_air / (temp + 273.15)
     End Function
 
     Public Function Calc_Density_temp_umid_RH(temp As Decimal,
@@ -32,9 +28,8 @@ Module Calc_Psyco_SI
         Dim RH As Decimal = Calc_RH_temp_umid_AbsDry(temp, umid, press_atm)
         ' Magnus form of the saturation pressure in hPa (6.112 at 0 °C), scaled by the derived RH.
         Dim Psat As Decimal = RH * (6.112 * Math.Exp(17.62 * temp / (243.12 + temp)))
-        Dim Density As Double = ((press_atm / (0.2871 * (273.15 + temp))) -
-                                 ((1.316259694113021 * Psat) / (273.15 + temp))) / 1000
-        Return Density
+        Return ((press_atm / (0.2871 * (273.15 + temp))) -
+                ((1.316259694113021 * Psat) / (273.15 + temp))) / 1000
     End Function
 
     ''' <summary>
@@ -42,13 +37,12 @@ Module Calc_Psyco_SI
     ''' temperature, so 0 °C gives 6.1078 rather than 6.1092.
     ''' </summary>
     Public Function Calc_Psat_T(temp As Decimal)
-        Dim Psat_sub1, Psat_sub2, Psat As Decimal
+        Dim Psat_sub1, Psat_sub2 As Decimal
         Psat_sub1 = 6.107799961 + temp * (0.4436518521 + temp * (0.01428945805 + temp * (0.0002650648471 + temp * (3.031240396E-06 + temp * (2.034080948E-08 + temp * 6.136820929E-11)))))
 
         Psat_sub2 = 6.109177956 + temp * (0.503469897 + temp * (0.01886013408 + temp * (0.0004176223716 + temp * (5.82472028E-06 + temp * (4.838803174E-08 + temp * 1.838826904E-10)))))
 
-        Psat = Math.Min(Psat_sub1, Psat_sub2)
-        Return Psat
+        Return Math.Min(Psat_sub1, Psat_sub2)
     End Function
 
     Public Function Calc_PSat_temp(temp As Decimal)
@@ -90,13 +84,9 @@ Module Calc_Psyco_SI
                                       umid As Decimal,
                                       press_atm As Decimal)
 
-        Dim Avogadro As Decimal = 602214179000000000000000D
-        Dim Boltzmann As Decimal = 0.0000000000000000000000138065D
         Dim Molar_mass_water As Decimal = 18.01534
         Dim Molar_mass_air As Decimal = 28.9644
-        Dim R_air As Decimal = Avogadro * Boltzmann
         Dim Pvap As Decimal
-        Dim Pwat As Decimal = Calc_PSat_temp(temp)
 
         ' With the molar masses of water and dry air, this turns
         ' specific humidity into vapour mole fraction. For example, 10 g/kg gives 28.9644 /
@@ -131,11 +121,6 @@ Module Calc_Psyco_SI
                                      umid As Decimal,
                                      press_atm As Decimal)
 
-        Dim Avogadro As Decimal = 602214179000000000000000D
-        Dim Boltzmann As Decimal = 0.0000000000000000000000138065D
-        Dim Molar_mass_water As Decimal = 18.01534
-        Dim Molar_mass_air As Decimal = 28.9644
-        Dim R_air As Decimal = Avogadro * Boltzmann
         Dim Pwat As Decimal = Calc_PSat_temp(temp)
         Dim Pvap As Decimal = (Pwat * umid) / 100
 
@@ -163,11 +148,8 @@ Module Calc_Psyco_SI
                                     umid As Decimal,
                                     press_atm As Decimal)
 
-        Dim Avogadro As Decimal = 602214179000000000000000D
-        Dim Boltzmann As Decimal = 0.0000000000000000000000138065D
         Dim Molar_mass_water As Decimal = 18.01534
         Dim Molar_mass_air As Decimal = 28.9644
-        Dim R_air As Decimal = Avogadro * Boltzmann
         Dim Pwat As Decimal = Calc_PSat_temp(temp)
         Dim Pvap As Decimal = (Pwat * umid) / 100
         ' Vapour pressure over total pressure, both in hPa, gives the vapour mole fraction.
@@ -189,18 +171,14 @@ Module Calc_Psyco_SI
                                     umid As Decimal,
                                     press_atm As Decimal)
 
-        Dim Avogadro As Decimal = 602214179000000000000000D
-        Dim Boltzmann As Decimal = 0.0000000000000000000000138065D
         Dim Molar_mass_water As Decimal = 18.01534
         Dim Molar_mass_air As Decimal = 28.9644
-        Dim R_air As Decimal = Avogadro * Boltzmann
         Dim Pwat As Decimal = Calc_PSat_temp(temp)
         Dim Pvap As Decimal = (Pwat * umid) / 100
         Dim Frac_vap As Decimal = Pvap / (press_atm / 100)
         Dim Imp_parz_vapor As Decimal = (Frac_vap * Molar_mass_water) / ((Frac_vap * Molar_mass_water) + ((1.0 - Frac_vap) * Molar_mass_air))
-        Dim X As Decimal = Imp_parz_vapor
 
-        Calc_AbsWet_temp_umid_RH = X * 1000
+        Calc_AbsWet_temp_umid_RH = Imp_parz_vapor * 1000
     End Function
 
     ''' <summary>
@@ -210,11 +188,8 @@ Module Calc_Psyco_SI
                                     umid As Decimal,
                                     press_atm As Decimal)
 
-        Dim Avogadro As Decimal = 602214179000000000000000D
-        Dim Boltzmann As Decimal = 0.0000000000000000000000138065D
         Dim Molar_mass_water As Decimal = 18.01534
         Dim Molar_mass_air As Decimal = 28.9644
-        Dim R_air As Decimal = Avogadro * Boltzmann
         ' Converts to g per kg of moist air, the basis the mole-fraction formula expects. For
         ' example, 7.26 becomes 7.21.
         Dim Imp_parz_vapor As Decimal = umid / (1 + (umid / 1000))
@@ -233,11 +208,8 @@ Module Calc_Psyco_SI
                                     umid As Decimal,
                                     press_atm As Decimal)
 
-        Dim Avogadro As Decimal = 602214179000000000000000D
-        Dim Boltzmann As Decimal = 0.0000000000000000000000138065D
         Dim Molar_mass_water As Decimal = 18.01534
         Dim Molar_mass_air As Decimal = 28.9644
-        Dim R_air As Decimal = Avogadro * Boltzmann
 
         Dim Frac_vap As Decimal = Molar_mass_air / (Molar_mass_air - (Molar_mass_water * (1 - (1000.0 / umid))))
 
@@ -345,8 +317,7 @@ Module Calc_Psyco_SI
     Public Function Calc_Enthalpy_Tdb_Abs(temp As Decimal, umid As Decimal)
         Dim spec_heat_dry_air = 1.00545 * temp ' calore specifico dell'aria secca in kj/kg*°C
         Dim spec_heat_wat_vap = 1.85894 * temp + 2500.827 ' calore specifico del vapor d'acqua in kj/kg*°C
-        Dim Enthalpy = spec_heat_dry_air + spec_heat_wat_vap * (umid / 1000) 'Entalpia dell'aria umida per kg di aria secca
-        Return Enthalpy
+        Return spec_heat_dry_air + spec_heat_wat_vap * (umid / 1000) 'Entalpia dell'aria umida per kg di aria secca
     End Function
 
 End Module

@@ -94,7 +94,7 @@ Partial Public Class FormMain
 
                 ' If 35 g/kg is above saturation at the inlet temperature, the saturated value is
                 ' used instead. It is truncated to two decimals, e.g. 12.3456 becomes 12.34.
-                If Int(Calc_RH_temp_umid_AbsDry(Val(TxtInTPro.Text), Val(MaxXHumidity), PressIn)) > 100 Then
+                If Int(Calc_RH_temp_umid_AbsDry(Val(TxtInTPro.Text), MaxXHumidity, PressIn)) > 100 Then
                     RoundValue = Truncate(Calc_AbsDry_temp_umid_RH(Val(TxtInTPro.Text), 100, PressIn) * 10 ^ 2) / 10 ^ 2
                     TxtInXPro.Text = FORMAT_NUM(Str(RoundValue).Trim, True, 2)
                 Else
@@ -198,7 +198,7 @@ Partial Public Class FormMain
             TxtInXRig.BackColor = BackColorSave
             If Val(TxtInXRig.Text) > MaxXHumidityRig Then
 
-                If Int(Calc_RH_temp_umid_AbsDry(Val(TxtInTRig.Text), Val(MaxXHumidityRig), PressIn)) > 100 Then
+                If Int(Calc_RH_temp_umid_AbsDry(Val(TxtInTRig.Text), MaxXHumidityRig, PressIn)) > 100 Then
                     RoundValue = Truncate(Calc_AbsDry_temp_umid_RH(Val(TxtInTRig.Text), 100, PressIn) * 10 ^ 2) / 10 ^ 2
                     TxtInXRig.Text = FORMAT_NUM(Str(RoundValue).Trim, True, 2)
                 Else
@@ -483,7 +483,6 @@ Partial Public Class FormMain
 
         'parameter temp °F  reactivation air
         Dim TinFRigOut As Decimal = TinSTMRig * 1.8 + 32
-        Dim TinFPro As Decimal = ToutF
 
 
         Dim Y00Pro As Decimal
@@ -512,9 +511,8 @@ Partial Public Class FormMain
         'excel calculation tranche
         Dim ResultCalc As Result
 
-        ' The process inlet temperature is passed twice as ToutF and TinFPro, and Y1Pro is also
-        ' passed twice.
-        ResultCalc = Calc(AutoRPHRotor, RotorSpeed, OutPurgeInRig, SectorDegreePurge, SectorDegreeRig, DryAirVelFpm, RigAirVelFpm, PurgeAirVelFpm, ToutF, TinFRigOut, TinFPro, Y1Pro, Y1Rig, Y1Pro, RotorTickness, 0)
+        ' The process inlet temperature ToutF is passed twice, and so is Y1Pro.
+        ResultCalc = Calc(AutoRPHRotor, RotorSpeed, OutPurgeInRig, SectorDegreePurge, SectorDegreeRig, DryAirVelFpm, RigAirVelFpm, PurgeAirVelFpm, ToutF, TinFRigOut, ToutF, Y1Pro, Y1Rig, Y1Pro, RotorTickness, 0)
         ' Calc returns Nothing, an empty Result, when it refused to run; no result is shown then.
         If ResultCalc.Equals(New Result) Then
             ButtonCalc.UseWaitCursor = False

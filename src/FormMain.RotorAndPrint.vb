@@ -174,7 +174,6 @@ Ciclo:
     ''' below.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        Dim CurrDir As String = System.Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
         ' Positions below are hundredths of an inch, as PageBounds gives them. Mono's printer graphics
         ' size text as if that unit were a point; points scaled by 0.72 bring both to hundredths there.
         If Type.GetType("Mono.Runtime") IsNot Nothing Then
@@ -197,7 +196,6 @@ Ciclo:
         Dim headerX As Integer = 0
         Dim footerY As Integer = 0
         Dim footerX As Integer = 0
-        Dim yLeft As Integer
         Dim rActSteam As String
         Dim xImage As Integer
         Dim strfmt As StringFormat
@@ -297,7 +295,7 @@ Ciclo:
         ' The dry air flow prints in bold when the manual value from ChangeDryAirFlow differs from
         ' the calculated flow. Val gives 0 for non-numeric text, so such text with a non-zero
         ' override also prints bold.
-        If CheckBox1.Checked = True And Val(TxtDryAirFlow.Text) <> CDbl(ChangeDryAirFlow.Value) Then
+        If CheckBox1.Checked = True And Val(TxtDryAirFlow.Text) <> ChangeDryAirFlow.Value Then
             fontHTitle = New Font("Arial", 10, FontStyle.Bold, GraphicsUnit.Point)
         End If
         PrHeadTitle = Dry + " m3/h"

@@ -14,9 +14,8 @@ Partial Public Class FormUtility
         If RadioButtonCV_RH3.Checked = True Then
             ' RH above 100 is clamped and written back before use.
             If Val(TxtInRH3.Text) > 100 Then TxtInRH3.Text = FORMAT_NUM(Str(100).Trim, True, 1)
-            Dim T_res As Object = Calc_AbsDry_temp_umid_RH(Val(TxtInTdb3.Text), Val(TxtInRH3.Text), Pressure_Atm) * 10 ^ 2
             ' Truncates rather than rounds, e.g. 7.4689 -> 746.89 -> 746 -> 7.46.
-            Dim T_arr As Decimal = Math.Truncate(T_res) / 10 ^ 2
+            Dim T_arr As Decimal = Math.Truncate(Calc_AbsDry_temp_umid_RH(Val(TxtInTdb3.Text), Val(TxtInRH3.Text), Pressure_Atm) * 10 ^ 2) / 10 ^ 2
             TxtInAbs3.Text = FORMAT_NUM(Str(T_arr).Trim, True, 2)
         Else
             'se l'umidità relativa è 100 calcolo anche il titolo asciutto e lo scrivo 
@@ -24,16 +23,14 @@ Partial Public Class FormUtility
 
                 ' Absolute humidity above saturation is cut back to its value at RH 100 before RH
                 ' is recomputed, so RH never shows above 100.
-                Dim T_res As Object = Calc_AbsDry_temp_umid_RH(Val(TxtInTdb3.Text), 100, Pressure_Atm) * 10 ^ 2
-                Dim T_arr As Decimal = Math.Truncate(T_res) / 10 ^ 2
+                Dim T_arr As Decimal = Math.Truncate(Calc_AbsDry_temp_umid_RH(Val(TxtInTdb3.Text), 100, Pressure_Atm) * 10 ^ 2) / 10 ^ 2
 
                 TxtInAbs3.Text = FORMAT_NUM(Str(T_arr).Trim, True, 2)
 
             End If
 
 
-            Dim T_res2 As Object = Calc_RH_temp_umid_AbsDry(Val(TxtInTdb3.Text), Val(TxtInAbs3.Text), Pressure_Atm) * 10 ^ 1
-            Dim T_arr2 As Decimal = Math.Truncate(T_res2) / 10 ^ 1
+            Dim T_arr2 As Decimal = Math.Truncate(Calc_RH_temp_umid_AbsDry(Val(TxtInTdb3.Text), Val(TxtInAbs3.Text), Pressure_Atm) * 10 ^ 1) / 10 ^ 1
             TxtInRH3.Text = FORMAT_NUM(Str(T_arr2).Trim, True, 1)
 
         End If
@@ -45,8 +42,7 @@ Partial Public Class FormUtility
             'se radio è su relativa ed è checked ,opzione 1 ,non vedo il titolo , calcola il titolo sulla base dell'umidità relativa e mostra i 2 risultati
             If Val(TxtInRH4.Text) > 100 Then TxtInRH4.Text = FORMAT_NUM(Str(100).Trim, True, 1)
 
-            Dim T_res4 As Object = Calc_AbsDry_temp_umid_RH(Val(TxtInTdb4.Text), Val(TxtInRH4.Text), Pressure_Atm) * 10 ^ 2
-            Dim T_arr4 As Decimal = Math.Truncate(T_res4) / 10 ^ 2
+            Dim T_arr4 As Decimal = Math.Truncate(Calc_AbsDry_temp_umid_RH(Val(TxtInTdb4.Text), Val(TxtInRH4.Text), Pressure_Atm) * 10 ^ 2) / 10 ^ 2
             TxtInAbs4.Text = FORMAT_NUM(Str(T_arr4).Trim, True, 2)
         Else
             ' se radio punto 4 asciutto è checked , visibile il titolo  , calcola l'umidità in base al titolo e mostra i 2 risultati
@@ -63,8 +59,7 @@ Partial Public Class FormUtility
             'se l'umidità relativa è 100 calcolo anche il titolo asciutto e lo scrivo 
             If Calc_RH_temp_umid_AbsDry(Val(TxtInTdb4.Text), Titolo4, Pressure_Atm) > 100 Then
 
-                Dim T_res As Object = Calc_AbsDry_temp_umid_RH(Val(TxtInTdb4.Text), 100, Pressure_Atm) * 10 ^ 2
-                Dim T_arr As Decimal = Math.Truncate(T_res) / 10 ^ 2
+                Dim T_arr As Decimal = Math.Truncate(Calc_AbsDry_temp_umid_RH(Val(TxtInTdb4.Text), 100, Pressure_Atm) * 10 ^ 2) / 10 ^ 2
 
                 TxtInAbs4.Text = FORMAT_NUM(Str(T_arr).Trim, True, 2)
                 ' Reread from the box so the RH below uses the same truncated saturation value
@@ -72,8 +67,7 @@ Partial Public Class FormUtility
                 Titolo4 = Val(TxtInAbs4.Text)
             End If
 
-            Dim T_res4_2 As Object = Calc_RH_temp_umid_AbsDry(Val(TxtInTdb4.Text), Titolo4, Pressure_Atm) * 10 ^ 1
-            Dim T_arr4_2 As Decimal = Math.Truncate(T_res4_2) / 10 ^ 1
+            Dim T_arr4_2 As Decimal = Math.Truncate(Calc_RH_temp_umid_AbsDry(Val(TxtInTdb4.Text), Titolo4, Pressure_Atm) * 10 ^ 1) / 10 ^ 1
             TxtInRH4.Text = FORMAT_NUM(Str(T_arr4_2).Trim, True, 1)
 
         End If

@@ -4,7 +4,6 @@ Partial Public Class FormUtility2
     Private Sub ButtonCalcTotalLoad_Room_Click(sender As Object, e As EventArgs) Handles ButtonCalcTotalLoad_Room.Click
 
         Dim LVal As Decimal
-        Dim Altitude As Integer
         Dim Press_atm As Integer
         Dim AbsTemp1 As Decimal
         Dim LoadPeople As Decimal
@@ -15,8 +14,7 @@ Partial Public Class FormUtility2
 
         ' Press_atm is an Integer, so any fraction from the conversion is rounded away before
         ' every humidity step.
-        Altitude = ChangeAltitude.Value
-        Press_atm = Calc_press_atm(Altitude)
+        Press_atm = Calc_press_atm(ChangeAltitude.Value)
 
         If RadioButtonCV_RH1.Checked = True Then
             If (Val(TxtInRH1.Text) > 100) Then TxtInRH1.Text = FORMAT_NUM(Str(100).Trim, True, 1)
@@ -110,7 +108,7 @@ Partial Public Class FormUtility2
         Ma = 8
 
         ' SelectedIndex + 1, so the default index 2 gives Fa = 3. With no selection, Fa is 0.
-        Fa = Val(ComboBoxKindRoom.SelectedIndex) + 1
+        Fa = ComboBoxKindRoom.SelectedIndex + 1
 
         ' Uses Ma = 8, so it must run before Ma is reassigned below. The area term is four walls
         ' plus one L×W face. Example: L=10, W=5, H=3 and Fa=3 give (15×3×2 + 50) = 140 m², times a
@@ -148,7 +146,7 @@ Partial Public Class FormUtility2
             CoeffPackDoor = 0.0
         End If
 
-        TotalVentilationOutdoor = (Val(TxtMechanicalVent.Text) + CDbl(HOuttest) + CDbl(FG_door)) * CDbl(CoeffPackWall) + (mAria * CoeffPackDoor)
+        TotalVentilationOutdoor = (Val(TxtMechanicalVent.Text) + HOuttest + FG_door) * CoeffPackWall + (mAria * CoeffPackDoor)
 
         If ComboBoxPositionWall.SelectedIndex = 0 Then
             CoeffPackWall = 0.0
@@ -162,7 +160,7 @@ Partial Public Class FormUtility2
             CoeffPackDoor = 1.0
         End If
 
-        TotalVentilationRooms = (Val(TxtMechanicalVent.Text) + CDbl(HOuttest) + CDbl(FG_door)) * CDbl(CoeffPackWall) + (mAria * CoeffPackDoor)
+        TotalVentilationRooms = (Val(TxtMechanicalVent.Text) + HOuttest + FG_door) * CoeffPackWall + (mAria * CoeffPackDoor)
 
         ' Condition 2 is subtracted in both terms, condition 1 pairs with the outdoor flow and
         ' condition 3 with the surrounding-room flow. Example: 500 m3/h with a difference of 4
@@ -173,7 +171,7 @@ Partial Public Class FormUtility2
         TxtTotalLoadVentilation.Text = FORMAT_NUM(Str(LVal).Trim, True, 1)
 
         'calcolo carico umidità totale del locale
-        RPO = CDbl(LVal) + Val(TxtTotalLoadPeople.Text) + Val(TxtTotalLoadOther.Text)
+        RPO = LVal + Val(TxtTotalLoadPeople.Text) + Val(TxtTotalLoadOther.Text)
         RPO = Math.Round(RPO, 1)
         ' Concatenating a Decimal follows the current culture and may give a comma, so it is
         ' replaced to keep a dot.
