@@ -1,5 +1,3 @@
-Imports System.Math
-
 Module Calculate_Sub
     ''' <summary>
     ''' Returns Umid raised by an error percentage interpolated within its band, from 30 % near 0

@@ -1,10 +1,4 @@
 Imports System.Math
-Imports System.Data.OleDb
-Imports System.Net.Mail
-Imports System.Drawing.Printing
-Imports System.Drawing.Drawing2D
-Imports DBMDLL
-
 
 Partial Public Class FormMain
     Inherits System.Windows.Forms.Form

@@ -1,8 +1,3 @@
-Imports DBMDLL
-Imports System.Data.SqlClient
-Imports System.Xml.XPath
-Imports System.Math
-
 Partial Public Class FormMain
     Inherits System.Windows.Forms.Form
 

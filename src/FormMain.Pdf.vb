@@ -1,5 +1,3 @@
-Imports DBMDLL
-
 Partial Public Class FormMain
     Inherits System.Windows.Forms.Form
 

@@ -1,8 +1,3 @@
-Imports System.Data.Odbc
-
-Imports PdfSharp
-Imports PdfSharp.Pdf
-Imports PdfSharp.Drawing
 Imports PdfSharp.Fonts
 
 Partial Public Class FormMain

@@ -1,9 +1,6 @@
 Option Strict On
 Option Explicit On
 
-Imports System.Math, System.IO
-Imports System.Xml, DBMDLL
-
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class FormMain
     Inherits System.Windows.Forms.Form

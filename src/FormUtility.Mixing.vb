@@ -1,9 +1,5 @@
 Option Strict Off
 Option Explicit On
-Imports DBMDLL
-Imports PdfSharp
-Imports PdfSharp.Drawing
-Imports PdfSharp.Pdf
 Partial Public Class FormUtility
     Inherits System.Windows.Forms.Form
 
