@@ -6,10 +6,10 @@ Module Calculate_Sub
     Public Function CalcPercentageOutP(Umid As Decimal)
         ' Calculate Percentage Output of Probe
         ' Global Accuracy on Full Range (kt)
-        Dim RangeHalfLimit As Decimal
+        Dim RangeStepGA As Decimal
         Dim StartStepGA As Decimal
         Dim EndStepGA As Decimal
-        Dim MidPointGA As Decimal
+        Dim OffsetStepGA As Decimal
         Dim ErrObtPerc As Decimal
         Dim MinErrGlobFullS As Decimal
         Dim MaxErrGlobFullS As Decimal
@@ -67,9 +67,9 @@ Module Calculate_Sub
 
         ' Values below 0 fall into the first band and extrapolate above 30 %. Values over 40 stay
         ' at 1 %, because both ends of the last band are 1.
-        RangeHalfLimit = EndStepGA - StartStepGA
-        MidPointGA = Umid - StartStepGA
-        ErrObtPerc = MidPointGA / RangeHalfLimit
+        RangeStepGA = EndStepGA - StartStepGA
+        OffsetStepGA = Umid - StartStepGA
+        ErrObtPerc = OffsetStepGA / RangeStepGA
 
         Dim ErrObtained As Decimal = MaxErrGlobFullS - MinErrGlobFullS
         Dim ErrAbs As Decimal = ErrObtained * ErrObtPerc

@@ -297,7 +297,7 @@ Partial Public Class FormMain
         Dim PurgeAirVelFpm As Decimal = PurgeAirVel * 196.850393700787
 
         'parameter temp °F inlet process air
-        Dim ToutF As Decimal = Val(TxtInTPro.Text) * 1.8 + 32
+        Dim TinFPro As Decimal = Val(TxtInTPro.Text) * 1.8 + 32
         Dim RhoRig As Decimal
         Dim TinSTMRig As Decimal
         Dim ReactvationPowerNeed As Decimal
@@ -461,18 +461,18 @@ Partial Public Class FormMain
             End If
         End If
 
-        Dim ReactvationPowerGas As Decimal
+        Dim ReactivationMoistureGas As Decimal
         If RadioButtonRegGas.Checked = True Then
             ' A supply of 53 gives 53 * 0.0943 = 5.0 m3/h.
             ReactivationFlowGas = ReactvationPowerSupply * 0.09433962264150944
             ' The untruncated gas flow is used here. The result is added to the reactivation
             ' absolute humidity below. For 5 m3/h and 1000 m3/h of air: 5 * 0.7 * 1000 / 1.2 /
             ' 1000 = 2.92.
-            ReactvationPowerGas = ReactivationFlowGas * 0.7 * 1000 / 1.2 / ReactivationAirFlow
+            ReactivationMoistureGas = ReactivationFlowGas * 0.7 * 1000 / 1.2 / ReactivationAirFlow
             ReactivationFlowGas = Truncate(ReactivationFlowGas * 10 ^ 1) / 10 ^ 1
             Label_FlowGas.Text = Replace(Str(ReactivationFlowGas), ",", ".") & " m3/h"
         Else
-            ReactvationPowerGas = 0
+            ReactivationMoistureGas = 0
         End If
 
         'parameter temp °F  reactivation air
@@ -496,17 +496,17 @@ Partial Public Class FormMain
         Dim Y1Rig As Decimal
         If RadioButtonReactAir2.Checked = True Then
             Y0Rig = Calc_AbsDry_temp_umid_RH(Val(TxtInTRig.Text), Val(TxtInRHRig.Text), PressIn)
-            Y1Rig = (Y0Rig + ReactvationPowerGas) * 7
+            Y1Rig = (Y0Rig + ReactivationMoistureGas) * 7
         Else
-            Y1Rig = (Val(TxtInXRig.Text) + ReactvationPowerGas) * 7
+            Y1Rig = (Val(TxtInXRig.Text) + ReactivationMoistureGas) * 7
         End If
 
 
         'excel calculation tranche
         Dim ResultCalc As Result
 
-        ' The process inlet temperature ToutF is passed twice, and so is Y1Pro.
-        ResultCalc = Calc(AutoRPHRotor, RotorSpeed, OutPurgeInRig, SectorDegreePurge, SectorDegreeRig, DryAirVelFpm, RigAirVelFpm, PurgeAirVelFpm, ToutF, TinFRigOut, ToutF, Y1Pro, Y1Rig, Y1Pro, RotorTickness, 0)
+        ' The process inlet temperature TinFPro is passed twice, and so is Y1Pro.
+        ResultCalc = Calc(AutoRPHRotor, RotorSpeed, OutPurgeInRig, SectorDegreePurge, SectorDegreeRig, DryAirVelFpm, RigAirVelFpm, PurgeAirVelFpm, TinFPro, TinFRigOut, TinFPro, Y1Pro, Y1Rig, Y1Pro, RotorTickness, 0)
         ' Calc returns Nothing, an empty Result, when it refused to run; no result is shown then.
         If ResultCalc.Equals(New Result) Then
             ButtonCalc.UseWaitCursor = False

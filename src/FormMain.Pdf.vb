@@ -532,16 +532,16 @@ Partial Public Class FormMain
             graphic.DrawLine(line, 400, 406, 565, 406)
         End If
 
-        Dim pnt As String
-        pnt = Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
+        Dim DesktopPath As String
+        DesktopPath = Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
 
         Dim isOpen As Boolean = False
         ' Opening the existing file with FileShare.None fails with an IOException while another
         ' program still holds it, which is how a copy open in a viewer is detected. The stream is
         ' only a probe and is closed straight away so it does not lock the file itself.
-        If My.Computer.FileSystem.FileExists(pnt & "\" & ComboBoxModel.Text & "_" & TxtProjectName.Text & ".pdf") Then   'Apro il file per verificare se aperto dall'utente
+        If My.Computer.FileSystem.FileExists(DesktopPath & "\" & ComboBoxModel.Text & "_" & TxtProjectName.Text & ".pdf") Then   'Apro il file per verificare se aperto dall'utente
             Try
-                Dim fs As IO.FileStream = IO.File.Open($"{pnt}\{ComboBoxModel.Text}_{TxtProjectName.Text}.pdf", IO.FileMode.Open,
+                Dim fs As IO.FileStream = IO.File.Open($"{DesktopPath}\{ComboBoxModel.Text}_{TxtProjectName.Text}.pdf", IO.FileMode.Open,
                                                       IO.FileAccess.Read,
                                                       IO.FileShare.None)
                 ' Closing here releases the probe handle before any save is attempted on the same
@@ -565,13 +565,13 @@ Partial Public Class FormMain
         ' A file that exists but is not locked is never overwritten silently: the user is told and
         ' asked for a path. If the dialog is cancelled, nothing is saved and no further message is
         ' shown.
-        If My.Computer.FileSystem.FileExists(pnt & "\" & ComboBoxModel.Text & "_" & TxtProjectName.Text & ".pdf") Then
+        If My.Computer.FileSystem.FileExists(DesktopPath & "\" & ComboBoxModel.Text & "_" & TxtProjectName.Text & ".pdf") Then
             MsgBox("The PDF File (" & ComboBoxModel.Text & "_" & TxtProjectName.Text & ") it already exists", MsgBoxStyle.Information)
 
             SaveFileDialog1.Filter = "PDF files (*.pdf)|*.pdf|All files (*.*)|*.*"
             SaveFileDialog1.FilterIndex = 1
 
-            SaveFileDialog1.InitialDirectory = pnt
+            SaveFileDialog1.InitialDirectory = DesktopPath
             SaveFileDialog1.FileName = ComboBoxModel.Text & "_" & TxtProjectName.Text
 
             If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
@@ -581,7 +581,7 @@ Partial Public Class FormMain
             ' The desktop path and file name are built from the model and project text exactly as
             ' in the checks above, so all of them must stay in step. For example, "AD600" and
             ' "Hall" give "AD600_Hall.pdf".
-            pdf.Save($"{pnt}\{ComboBoxModel.Text}_{TxtProjectName.Text}.pdf")
+            pdf.Save($"{DesktopPath}\{ComboBoxModel.Text}_{TxtProjectName.Text}.pdf")
             MsgBox("The PDF File has been created on the Desktop" & vbCrLf &
                    "File name: " & ComboBoxModel.Text & "_" & TxtProjectName.Text, MsgBoxStyle.Information)
         End If

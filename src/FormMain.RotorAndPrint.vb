@@ -191,7 +191,7 @@ Ciclo:
 
         Dim headerTitle As String
         Dim footerTitle As String
-        Dim t_Tecnici As String
+        Dim TipoDeshum As String
         Dim headerY As Integer = 0
         Dim headerX As Integer = 0
         Dim footerY As Integer = 0
@@ -233,19 +233,19 @@ Ciclo:
         headerY = e.PageBounds.Top + altLog + 50
         rowHead = New RectangleF(headerX, headerY, e.PageBounds.Width - headerX - 60, 60)
         If RadioButtonRegEle.Checked = True Then
-            t_Tecnici = "E"
+            TipoDeshum = "E"
             ' For electric and gas regeneration, this overwrites the field itself with the supply
             ' power. The on-screen value changes too, not only the printed one.
             ReactivationPowerSteam = ReactvationPowerSupply
         ElseIf RadioButtonRegGas.Checked = True Then
-            t_Tecnici = "G"
+            TipoDeshum = "G"
             ReactivationPowerSteam = ReactvationPowerSupply
         Else
-            t_Tecnici = "V"
+            TipoDeshum = "V"
         End If
         ' The model name on the sheet gets a one-letter suffix: E for electric, G for gas, V
         ' otherwise.
-        PrHeadTitle = "Project name: " + TxtProjectName.Text + vbCrLf + vbCrLf + "Dehumidifier: " + ComboBoxModel.Text + t_Tecnici
+        PrHeadTitle = "Project name: " + TxtProjectName.Text + vbCrLf + vbCrLf + "Dehumidifier: " + ComboBoxModel.Text + TipoDeshum
         fontHTitle = New Font("Arial", 12, FontStyle.Bold, GraphicsUnit.Point)
         strfmt.LineAlignment = StringAlignment.Near
         strfmt.Alignment = StringAlignment.Near
