@@ -454,7 +454,6 @@ Partial Public Class FormMain
         TxtOutRHRig.Text = ""
         TxtPowerReact.Text = ""
         TxtOutRHPro.Text = ""
-        TxtOutRHPro.Text = ""
         TxtOutRHPro.BackColor = Color.FromKnownColor(KnownColor.Window)
         TxtCapacity.Text = ""
         TxtCapacity24h.Text = ""

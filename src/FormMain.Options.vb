@@ -15,7 +15,6 @@ Partial Public Class FormMain
         TxtOutXRig.Text = ""
         TxtOutRHRig.Text = ""
         TxtPowerReact.Text = ""
-        TxtOutRHPro.Text = ""
         TxtOutRHPro.Text = "" : TxtOutRHPro.BackColor = System.Drawing.Color.FromKnownColor(System.Drawing.KnownColor.Window)
         TxtCapacity.Text = ""
         TxtCapacity24h.Text = ""
@@ -70,7 +69,6 @@ Partial Public Class FormMain
         TxtOutXRig.Text = ""
         TxtOutRHRig.Text = ""
         TxtPowerReact.Text = ""
-        TxtOutRHPro.Text = ""
         TxtOutRHPro.Text = "" : TxtOutRHPro.BackColor = System.Drawing.Color.FromKnownColor(System.Drawing.KnownColor.Window)
         TxtCapacity.Text = ""
         TxtCapacity24h.Text = ""
@@ -178,7 +176,6 @@ Partial Public Class FormMain
         TxtOutXRig.Text = ""
         TxtOutRHRig.Text = ""
         TxtPowerReact.Text = ""
-        TxtOutRHPro.Text = ""
         TxtOutRHPro.Text = "" : TxtOutRHPro.BackColor = System.Drawing.Color.FromKnownColor(System.Drawing.KnownColor.Window)
         TxtCapacity.Text = ""
         TxtCapacity24h.Text = ""

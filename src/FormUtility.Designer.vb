@@ -30,7 +30,7 @@ Partial Class FormUtility
         AddHandler TxtInQ1.KeyPress, AddressOf TxtInQ1_KeyPress
         AddHandler TxtInQ2.KeyPress, AddressOf TxtInQ2_KeyPress
         AddHandler TxtOutQ3.KeyPress, AddressOf TxtOutQ3_KeyPress
-        AddHandler TxtInQProcess.KeyPress, AddressOf TxtInProcess_KeyPress
+        AddHandler TxtInQProcess.KeyPress, AddressOf TxtInQProcess_KeyPress
         AddHandler TxtInTdb1.Leave, AddressOf TxtInTdb1_Leave
         AddHandler TxtInTdb2.Leave, AddressOf TxtInTdb2_Leave
         AddHandler TxtInTdb3.Leave, AddressOf TxtInTdb3_Leave
@@ -46,7 +46,7 @@ Partial Class FormUtility
         AddHandler TxtInQ1.Leave, AddressOf TxtInQ1_Leave
         AddHandler TxtInQ2.Leave, AddressOf TxtInQ2_Leave
         AddHandler TxtOutQ3.Leave, AddressOf TxtOutQ3_Leave
-        AddHandler TxtInQProcess.Leave, AddressOf TxtInProcess_Leave
+        AddHandler TxtInQProcess.Leave, AddressOf TxtInQProcess_Leave
         AddHandler TxtInTdb1.Enter, AddressOf TxtInTdb1_Enter
         AddHandler TxtInTdb1.Click, AddressOf TxtInTdb1_Click
         AddHandler TxtInTdb2.Enter, AddressOf TxtInTdb2_Enter
@@ -77,8 +77,8 @@ Partial Class FormUtility
         AddHandler TxtInQ2.Click, AddressOf TxtInQ2_Click
         AddHandler TxtOutQ3.Enter, AddressOf TxtOutQ3_Enter
         AddHandler TxtOutQ3.Click, AddressOf TxtOutQ3_Click
-        AddHandler TxtInQProcess.Enter, AddressOf TxtInProcess_Enter
-        AddHandler TxtInQProcess.Click, AddressOf TxtInProcess_Click
+        AddHandler TxtInQProcess.Enter, AddressOf TxtInQProcess_Enter
+        AddHandler TxtInQProcess.Click, AddressOf TxtInQProcess_Click
         AddHandler ButtonCalcMix.Click, AddressOf ButtonCalcMix_Click
         AddHandler CheckBoxQ1.CheckedChanged, AddressOf CheckBoxQ1_CheckedChanged
         AddHandler CheckBoxQ2.CheckedChanged, AddressOf CheckBoxQ2_CheckedChanged

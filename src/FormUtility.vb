@@ -187,11 +187,7 @@ Partial Public Class FormUtility
         keynumber = Calculate_Sub.NUMBERS_ONLY(TxtOutQ3.Text, keynumber, True, False, False)
         e.KeyChar = Chr(keynumber)
     End Sub
-    ''' <summary>
-    ''' The handlers named TxtInProcess act on TxtInQProcess, so both names have to be searched when
-    ''' changing this box.
-    ''' </summary>
-    Private Sub TxtInProcess_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TxtInQProcess_KeyPress(sender As Object, e As KeyPressEventArgs)
         Dim keynumber As Short = Asc(e.KeyChar)
         If IsNumeric(TxtInQProcess.Text) Then Oldcarica = TxtInQProcess.Text
         keynumber = Calculate_Sub.NUMBERS_ONLY(TxtInQProcess.Text, keynumber, True, False, False)
@@ -255,7 +251,7 @@ Partial Public Class FormUtility
     Private Sub TxtOutQ3_Leave(sender As Object, e As EventArgs)
         TxtOutQ3.Text = Calculate_Sub.FORMAT_NUM(TxtOutQ3.Text, False, 0)
     End Sub
-    Private Sub TxtInProcess_Leave(sender As Object, e As EventArgs)
+    Private Sub TxtInQProcess_Leave(sender As Object, e As EventArgs)
         TxtInQProcess.Text = Calculate_Sub.FORMAT_NUM(TxtInQProcess.Text, False, 0)
     End Sub
     ''' <summary>
@@ -474,17 +470,16 @@ Partial Public Class FormUtility
         End If
     End Sub
     ''' <summary>
-    ''' Same select-all as the other boxes. The handler name TxtInProcess refers to TxtInQProcess,
-    ''' as in its KeyPress and Leave handlers.
+    ''' Same select-all as the other boxes.
     ''' </summary>
-    Private Sub TxtInProcess_Enter(sender As Object, e As EventArgs)
+    Private Sub TxtInQProcess_Enter(sender As Object, e As EventArgs)
         ' Seleziona tutto il testo quando clicco all'interno 
         If Not String.IsNullOrEmpty(TxtInQProcess.Text) Then
             TxtInQProcess.SelectionStart = 0
             TxtInQProcess.SelectionLength = TxtInQProcess.Text.Length
         End If
     End Sub
-    Private Sub TxtInProcess_Click(sender As Object, e As EventArgs)
+    Private Sub TxtInQProcess_Click(sender As Object, e As EventArgs)
         ' Seleziona tutto il testo quando clicco all'interno 
         If Not String.IsNullOrEmpty(TxtInQProcess.Text) Then
             TxtInQProcess.SelectionStart = 0
