@@ -88,9 +88,8 @@ Module Calc_Psyco_SI
         Dim Molar_mass_air As Decimal = 28.9644
         Dim Pvap As Decimal
 
-        ' With the molar masses of water and dry air, this turns
-        ' specific humidity into vapour mole fraction. For example, 10 g/kg gives 28.9644 /
-        ' 1812.48 ≈ 0.01598.
+        ' With the molar masses of water and dry air, this turns specific humidity into vapour mole
+        ' fraction. For example, 10 g/kg gives 28.9644 / 1812.48 ≈ 0.01598.
         Dim Frac_vap As Decimal = Molar_mass_air / (Molar_mass_air - (Molar_mass_water * (1 - (1000.0 / umid))))
 
         ' Mole fraction times total pressure in hPa is the vapour pressure. At 101325 Pa, 0.01598
